@@ -1,0 +1,15 @@
+Imports System.IO
+
+Public Class help
+
+    Friend main As WarLegacy.main
+
+    Private Sub help_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The relative path resolves against the current working directory, not the program
+        ' folder.
+        Dim reader3 As StreamReader = New StreamReader("data\resources\german\help\main.wal")
+        Me.helpmain.Text = reader3.ReadToEnd()
+        reader3.Close()
+        reader3.Dispose()
+    End Sub
+End Class

@@ -1,0 +1,90 @@
+Imports System.IO
+Public Class holzfälleranlage
+    Friend main As main
+    Friend b As savegame
+
+    Private Sub holzfälleranlage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        securetimer1.Interval = "10"
+
+        securetimer1.Start()
+
+        Dim holzinfo As New StreamReader("data\resources\german\desc\holzfäller.wal")
+
+        holzdesc.Text = holzinfo.ReadToEnd
+
+        holzinfo.Close()
+
+        holzinfo.Dispose()
+
+    End Sub
+
+    Private Sub holzclose_Click(sender As Object, e As EventArgs) Handles holzclose.Click
+        ' Hide keeps this instance and its running timer alive, so reopening it needs no new Load
+        ' and keeps the same main and b.
+        Me.Hide()
+
+    End Sub
+
+    ''' <summary>
+    ''' Every 10 ms this copies main's state into the window, so main must be set before the form
+    ''' loads. The buttons are only ever enabled here, never disabled.
+    ''' </summary>
+    Private Sub securetimer1_Tick(sender As Object, e As EventArgs) Handles securetimer1.Tick
+        If main.holzanzahlmain.Text < "1" Then
+
+        Else
+            holzweibarbeitzuweisen.Enabled = True
+        End If
+        If main.holzanzahlmain.Text < "1" Then
+        Else
+            holzweibarbeitweg.Enabled = True
+
+        End If
+        ' Lowering Maximum also clamps Value, so the spinner never offers more than the free
+        ' villagers.
+        holzweibarbeitanzahl.Maximum = main.dorfweibanzahlmain.Text
+        holzweibarbeitweganzahl.Maximum = main.weibarbeitholz.Text
+        anzahlholzdesc.Text = main.holzanzahlmain.Text
+        verfügbarearbeiter.Text = main.dorfweibanzahlmain.Text
+        anzahlarbeiterholz.Text = main.weibarbeitholz.Text
+        ' Must stay within 0 to 10, the Maximum set in the designer, or setting Value throws.
+        holzinterval.Value = main.holzinterval.Value
+        holzabbauzahl.Text = main.holzmenge.Text
+    End Sub
+
+    Private Sub holzweibarbeitzuweisen_Click(sender As Object, e As EventArgs) Handles holzweibarbeitzuweisen.Click
+        main.weibarbeitholz.Text = CDbl(main.weibarbeitholz.Text) + holzweibarbeitanzahl.Value
+        main.dorfweibanzahlmain.Text = CDbl(main.dorfweibanzahlmain.Text) - holzweibarbeitanzahl.Value
+        MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
+        Dim string1 As Integer = Integer.Parse(anzahlarbeiterholz.Text)
+        Dim string2 As Integer = Integer.Parse(main.holzmenge.Text)
+        ' For example, 3 workers and 25 per worker give holzmenge 75.
+        Dim multiplay As Integer = Integer.Parse(string1 * string2)
+        main.holzmenge.Text = multiplay
+        Refresh()
+    End Sub
+
+    Private Sub holzweibarbeitweg_Click(sender As Object, e As EventArgs) Handles holzweibarbeitweg.Click
+        If holzabbauzahl.Text < "50" Then
+
+        Else
+            Dim string3 As Integer = Integer.Parse(anzahlarbeiterholz.Text)
+            Dim string4 As Integer = Integer.Parse(main.goldmenge.Text)
+            ' The / yields a Double. 100 / 4 parses as 25, but 100 / 3 or zero workers gives text
+            ' that Integer.Parse rejects.
+            Dim div As Integer = Integer.Parse(string4 / string3)
+
+
+            main.holzmenge.Text = div
+        End If
+
+        ' The timer keeps holzweibarbeitweganzahl.Maximum at the current worker count, which
+        ' bounds this subtraction.
+        main.weibarbeitholz.Text = CDbl(main.weibarbeitholz.Text) - holzweibarbeitweganzahl.Value
+        main.dorfweibanzahlmain.Text = CDbl(main.dorfweibanzahlmain.Text) + holzweibarbeitweganzahl.Value
+        MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
+        Refresh()
+
+    End Sub
+End Class

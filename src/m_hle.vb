@@ -1,0 +1,93 @@
+Public Class mühle
+    Friend main As main
+    Friend c As savegame
+    Friend loadgamescreen As mühle
+    Private Sub mühle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The string converts to 10 ms.
+        securetimer1.Interval = "10"
+        securetimer1.Start()
+
+        Dim mühledesc As New System.IO.StreamReader("data\resources\german\desc\mühle.wal")
+        Me.mühledesc.Text = mühledesc.ReadToEnd
+        mühledesc.Close()
+        mühledesc.Dispose()
+    End Sub
+
+    Private Sub goldmineclose_Click(sender As Object, e As EventArgs) Handles mühleclose.Click
+        ' Hiding keeps the instance and its timer alive; with no control box this button is the
+        ' only way out.
+        Me.Hide()
+    End Sub
+
+    Private Sub securetimer1_Tick(sender As Object, e As EventArgs) Handles securetimer1.Tick
+        If main.mühlenanzahlmain.Text >= "1" Then
+            nahrungweibarbeitzuweisen.Enabled = True
+        End If
+        If main.mühlenanzahlmain.Text >= "1" Then
+            nahrungweibarbeitweg.Enabled = True
+        End If
+
+
+        ' Caps the spinners at the free women for assigning and the working women for withdrawing.
+        nahrungweibarbeitanzahl.Maximum = main.dorfweibanzahlmain.Text
+        nahrungweibarbeitweganzahl.Maximum = main.weibarbeitnahrung.Text
+
+
+
+        anzahlmühledesc.Text = main.mühlenanzahlmain.Text
+        verfügbarearbeiter.Text = main.dorfweibanzahlmain.Text
+        anzahlarbeitermühle.Text = main.weibarbeitnahrung.Text
+        ' Must stay within 0 to 10, the bar's Maximum.
+        mühleinterval.Value = main.nahrunginterval.Value
+        mühleabbauzahl.Text = main.nahrungmenge.Text
+    End Sub
+
+    Private Sub nahrungweibarbeitzuweisen_Click(sender As Object, e As EventArgs) Handles nahrungweibarbeitzuweisen.Click
+
+        main.weibarbeitnahrung.Text += nahrungweibarbeitanzahl.Value
+
+        main.dorfweibanzahlmain.Text -= nahrungweibarbeitanzahl.Value
+
+        MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
+
+        Dim arbeitweiber As String = anzahlarbeitermühle.Text
+        Dim c As Integer = Integer.Parse(arbeitweiber)
+
+        Dim rohnahrung As String = main.nahrungmenge.Text
+        Dim d As Integer = Integer.Parse(rohnahrung)
+
+        ' anzahlarbeitermühle still holds the count from the last tick, before this assignment.
+        ' Example: 2 workers and 25 food give 50.
+        Dim calculate As Integer = Integer.Parse(c * d)
+
+        main.nahrungmenge.Text = calculate
+
+        Me.Refresh()
+    End Sub
+
+    Private Sub nahrungweibarbeitweg_Click(sender As Object, e As EventArgs) Handles nahrungweibarbeitweg.Click
+        ' Output drops by 25 only from 50 up, so it never falls below 25; 75 becomes 50.
+        If Val(mühleabbauzahl.Text) >= 50 Then
+            Dim arbeitweiber As String = anzahlarbeitermühle.Text
+            Dim c As Integer = Integer.Parse(arbeitweiber)
+
+            Dim rohnahrung As String = main.nahrungmenge.Text
+            Dim d As Integer = Integer.Parse(rohnahrung)
+
+            Dim calculate As Integer = Integer.Parse(d - 25)
+
+            main.nahrungmenge.Text = calculate
+
+        End If
+        
+        main.weibarbeitnahrung.Text -= nahrungweibarbeitweganzahl.Value
+
+        main.dorfweibanzahlmain.Text += nahrungweibarbeitweganzahl.Value
+
+        MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit entzogen!")
+
+
+        Me.Refresh()
+
+    End Sub
+End Class

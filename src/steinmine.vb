@@ -1,0 +1,82 @@
+''' <summary>
+''' Stone-mine dialog that mirrors and edits counts kept in main's controls. main must be set before
+''' the first timer tick, which reads it.
+''' </summary>
+Public Class steinmine
+    Friend main As main
+    Friend d As savegame
+    Friend loadgamescreen As steinmine
+
+    Private Sub steinmine_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        ' Every 10 ms the tick copies main's counts into this dialog.
+        securetimer1.Interval = "10"
+        securetimer1.Start()
+        Dim sSourceFile As New IO.StreamReader(("data\resources\german\desc\steinmine.wal"))
+        steinminedesc.Text = sSourceFile.ReadToEnd
+        sSourceFile.Close()
+        sSourceFile.Dispose()
+    End Sub
+
+    Private Sub steinmineclose_Click(sender As Object, e As System.EventArgs) Handles steinmineclose.Click
+        ' Hide keeps the form and its timer alive for reopening.
+        Hide()
+    End Sub
+
+    Private Sub securetimer1_Tick(sender As Object, e As System.EventArgs) Handles securetimer1.Tick
+        'started sichern
+        If main.steinmineanzahlmain.Text >= "1" Then
+            steinmannarbeitzuweisen.Enabled = True
+        End If
+
+        If main.steinmineanzahlmain.Text >= "1" Then
+            steinmannarbeitweg.Enabled = True
+        End If
+
+        ' Lowering Maximum also lowers a larger spinner Value, so neither spinner exceeds the free
+        ' or assigned workers.
+        steinmannarbeitanzahl.Maximum = main.dorfmannanzahlmain.Text
+        steinmannarbeitweganzahl.Maximum = main.mannarbeitstein.Text
+
+        anzahlsteinminedesc.Text = main.steinmineanzahlmain.Text
+        verfügbarearbeiter.Text = main.dorfmannanzahlmain.Text
+        anzahlarbeitersteinmine.Text = main.mannarbeitstein.Text
+        ' ProgressBar throws unless holzinterval stays within 0 to 10.
+        steininterval.Value = main.holzinterval.Value
+        steinabbauzahl.Text = main.steinmenge.Text
+
+    End Sub
+
+    Private Sub steinmannarbeitzuweisen_Click(sender As System.Object, e As System.EventArgs) Handles steinmannarbeitzuweisen.Click
+        'MannArbeit zu weisen
+        main.mannarbeitstein.Text += steinmannarbeitanzahl.Value
+        'Abzug der Dorfbewohner die in der Arbeit sind
+        main.dorfmannanzahlmain.Text -= steinmannarbeitanzahl.Value
+        ' The message box's modal loop lets the timer tick, so the parse below normally sees the
+        ' updated worker count.
+        MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
+        'productionsrechnung
+        Dim parse_verfügbarearbeiter As Integer = Integer.Parse(anzahlarbeitersteinmine.Text)
+        Dim parse_steinabbauzahl As Integer = Integer.Parse(main.steinmenge.Text)
+        ' E.g. 3 workers × 25 stones gives 75.
+        Dim produktion_a As Integer = Integer.Parse(parse_verfügbarearbeiter * parse_steinabbauzahl)
+        main.steinmenge.Text = produktion_a
+        Me.Refresh()
+    End Sub
+
+    Private Sub steinmannarbeitweg_Click(sender As System.Object, e As System.EventArgs) Handles steinmannarbeitweg.Click
+
+        If steinabbauzahl.Text >= "50" Then
+            Dim parse_verfügbarearbeiter As Integer = Integer.Parse(anzahlarbeitersteinmine.Text)
+            Dim parse_steinmenge As Integer = Integer.Parse(main.goldmenge.Text)
+            ' Integer.Parse needs a whole quotient and a nonzero worker count; 150 / 4 = 37.5
+            ' throws.
+            Dim produktion_g As Integer = Integer.Parse(parse_steinmenge / parse_verfügbarearbeiter)
+            main.steinmenge.Text = produktion_g
+        End If
+        main.mannarbeitstein.Text -= steinmannarbeitanzahl.Value
+        main.dorfmannanzahlmain.Text += steinmannarbeitanzahl.Value
+
+        MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
+        Me.Refresh()
+    End Sub
+End Class

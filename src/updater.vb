@@ -1,0 +1,70 @@
+Public Class updater
+
+    Private WithEvents httpclient As Net.WebClient
+    Private Pfad As String = Nothing
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startgame.Click
+        Dim Onlineversionint As Integer
+        Dim Clientversionint As Integer
+        Onlineversionint = CInt(versionscheck.Text)
+        Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini"))
+        If startgame.Text = "Start" Then
+            Shell("War Legacy 2013.exe", AppWinStyle.MinimizedFocus, False)
+            Me.Close()
+        ElseIf startgame.Text = "Updaten!" Then
+            While SaveFileDialog1.FileName = Nothing
+
+            End While
+            Pfad = SaveFileDialog1.FileName
+            Try
+                Me.Show()
+                httpclient = New System.Net.WebClient
+
+                Dim URL As String = "http://belbevik.com/warlegacy/patch/wl106a.exe"
+                Application.DoEvents()
+                httpclient.DownloadFileAsync(New Uri(URL), Pfad)
+                Application.DoEvents()
+            Catch ex As Exception
+                MsgBox("Es ist folgender Fehler aufgetreten:" & vbNewLine & ex.ToString, MsgBoxStyle.Critical, "Es ist ein Fehler aufgetreten!")
+                Exit Sub
+            End Try
+        Else
+            If Clientversionint = Onlineversionint Then
+                check1.Text = "Das Spiel ist auf der aktuellsten Version!"
+                startgame.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        End
+    End Sub
+
+    Private Sub updater_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        My.Computer.Network.DownloadFile("http://belbevik.com/warlegacy/version", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini", "", "", False, 100000, True)
+        Dim Onlineversionint As Integer
+        Dim Clientversionint As Integer
+        Onlineversionint = CInt(versionscheck.Text)
+        Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini"))
+        If Clientversionint > Onlineversionint Then
+            check1.Text = "Update verfügbar..."
+            startgame.Text = "Updaten!"
+        End If
+    End Sub
+
+    Private Sub httpclient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles httpclient.DownloadFileCompleted
+        MsgBox("Die Aktuelle Version der Anwendung wurde erfolgreich heruntergeladen! - Update wird Ausgeführt", MsgBoxStyle.Information, "ERFOLGREICH!")
+        Shell(Pfad, AppWinStyle.MinimizedFocus, False)
+        End
+    End Sub
+
+    Private Sub httpclient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles httpclient.DownloadProgressChanged
+        ProgressBar1.Value = e.ProgressPercentage
+
+        Dim totalMB As Single
+        Dim rcvdMB As Single
+        totalMB = CSng(e.TotalBytesToReceive / 1024000)
+        rcvdMB = CSng(e.BytesReceived / 1024000)
+        Label1.Text = CStr(rcvdMB) & " MB" & " von " & CStr(totalMB) & " MB"
+    End Sub
+End Class
