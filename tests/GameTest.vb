@@ -1,0 +1,74 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Base of every test: a fresh temporary folder holding a copy of data\ is the working directory,
+''' and the game's default form instances are disposed afterwards.
+''' </summary>
+Public MustInherit Class GameTest
+    Implements IDisposable
+
+    Private ReadOnly oldDirectory As String = Directory.GetCurrentDirectory()
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "warlegacy-" & Guid.NewGuid().ToString("N"))
+
+    Protected Sub New()
+        CopyFolder(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data"), Path.Combine(Folder, "data"))
+        Directory.SetCurrentDirectory(Folder)
+    End Sub
+
+    Private Shared Sub CopyFolder(source As String, target As String)
+        Directory.CreateDirectory(target)
+        For Each f In Directory.GetFiles(source)
+            File.Copy(f, Path.Combine(target, Path.GetFileName(f)))
+        Next
+        For Each d In Directory.GetDirectories(source)
+            CopyFolder(d, Path.Combine(target, Path.GetFileName(d)))
+        Next
+    End Sub
+
+    ''' <summary>Raises a timer's Tick as its interval would.</summary>
+    Protected Shared Sub Tick(timer As Timer, Optional times As Integer = 1)
+        Dim onTick = GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For i = 1 To times
+            onTick.Invoke(timer, {EventArgs.Empty})
+        Next
+    End Sub
+
+    ''' <summary>Raises a timer's Tick for as long as it stays enabled.</summary>
+    Protected Shared Sub TickWhileEnabled(timer As Timer)
+        For i = 1 To 1000
+            If Not timer.Enabled Then Return
+            Tick(timer)
+        Next
+        Throw New InvalidOperationException("timer never stopped")
+    End Sub
+
+    Protected Function ReadData(name As String) As String
+        Return File.ReadAllText(Path.Combine(Folder, "data", name))
+    End Function
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        ' Disposing the default instances makes the next test get new ones, as a fresh start would.
+        Dim forms = Game.Forms
+        For Each field In forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            Dim form = TryCast(field.GetValue(forms), Form)
+            If form IsNot Nothing Then
+                form.Dispose()
+                field.SetValue(forms, Nothing)
+            End If
+        Next
+        Directory.SetCurrentDirectory(oldDirectory)
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
+
+''' <summary>The game's own default form instances, as its code reaches them.</summary>
+Friend Module Game
+    Friend ReadOnly Property Forms As Global.WarLegacy.My.MyProject.MyForms
+        Get
+            Return Global.WarLegacy.My.MyProject.Forms
+        End Get
+    End Property
+End Module
