@@ -262,6 +262,7 @@ Public Class Console
 
         ' Gebaeute öffnen
         If commandline.Text = "vb_buildings_show" Then
+            gebäude.main = main
             gebäude.Show()
         End If
 

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class gebäude
     Inherits System.Windows.Forms.Form
 
-    Private Sub gebäude_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub gebäude_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         '###### Formatierung #####
         securitytimer.Interval = "10"
         securitytimer.Start()
@@ -92,13 +92,13 @@ Partial Public Class gebäude
             goldminebau.Enabled = False
         End If
 
-        If main.geld.Text >= 72 And main.holz.Text >= 56 And main.dorfmannanzahlmain.Text > 0 Or steinminebau.Text = "Abbruch" Then
+        If main.geld.Text >= 72 And main.holz.Text >= 56 And main.stein.Text >= 12 And main.dorfmannanzahlmain.Text > 0 Or steinminebau.Text = "Abbruch" Then
             steinminebau.Enabled = True
         Else
             steinminebau.Enabled = False
         End If
 
-        If main.geld.Text >= 19 And main.holz.Text >= 120 And main.stein.Text >= 12 And main.dorfmannanzahlmain.Text > 0 Or holzbau.Text = "Abbruch" Then
+        If main.geld.Text >= 19 And main.holz.Text >= 120 And main.dorfmannanzahlmain.Text > 0 Or holzbau.Text = "Abbruch" Then
             holzbau.Enabled = True
         Else
             holzbau.Enabled = False

@@ -413,7 +413,7 @@ Partial Public Class gebäude
     'Ende Kaserne ist gebaut
 
     'Start Forschungs Station wird gebaut
-    Private Sub forschungbau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub forschungbau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles forschungbau.Click
         Dim outputFilem As String = ("data\logbox.wal")
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class gebäude
     Inherits System.Windows.Forms.Form
 
-    Private Sub unibau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub unibau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles unibau.Click
         Dim logboxdatei As String = "data\logbox.wal"
 
         'Text einsetzen und aktualisieren

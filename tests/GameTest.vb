@@ -71,4 +71,10 @@ Friend Module Game
             Return Global.WarLegacy.My.MyProject.Forms
         End Get
     End Property
+
+    ''' <summary>Shows main as the loading screen does at its end.</summary>
+    Friend Function ShowMain() As Global.WarLegacy.main
+        Forms.main.Show()
+        Return Forms.main
+    End Function
 End Module
