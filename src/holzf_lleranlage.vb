@@ -70,7 +70,7 @@ Public Class holzfälleranlage
 
         Else
             Dim string3 As Integer = Integer.Parse(anzahlarbeiterholz.Text)
-            Dim string4 As Integer = Integer.Parse(main.goldmenge.Text)
+            Dim string4 As Integer = Integer.Parse(main.holzmenge.Text)
             ' The / yields a Double. 100 / 4 parses as 25, but 100 / 3 or zero workers gives text
             ' that Integer.Parse rejects.
             Dim div As Integer = Integer.Parse(string4 / string3)

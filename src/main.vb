@@ -393,7 +393,10 @@ Public Class main
     End Sub
 
     Private Sub dorfweibpicmain_Click(sender As Object, e As EventArgs) Handles dorfweibpicmain.Click
-
+        effektsound1.URL = "data/effekt/button01.mp3"
+        Dim weibarbeitfenster As New weibarbeit
+        weibarbeit.main = Me
+        weibarbeit.Show()
     End Sub
 
     Private Sub CheatToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheatToolStripMenuItem.Click
@@ -401,7 +404,10 @@ Public Class main
     End Sub
 
     Private Sub dorfmannpicmain_Click(sender As Object, e As EventArgs) Handles dorfmannpicmain.Click
-
+        effektsound1.URL = "data/effekt/button01.mp3"
+        Dim mannarbeitfenster As New mannarbeit
+        mannarbeit.main = Me
+        mannarbeit.Show()
     End Sub
 
     Private Sub einfacherfrontkämpferstatusmain_Click(sender As Object, e As EventArgs)

@@ -40,8 +40,8 @@ Public Class steinmine
         anzahlsteinminedesc.Text = main.steinmineanzahlmain.Text
         verfügbarearbeiter.Text = main.dorfmannanzahlmain.Text
         anzahlarbeitersteinmine.Text = main.mannarbeitstein.Text
-        ' ProgressBar throws unless holzinterval stays within 0 to 10.
-        steininterval.Value = main.holzinterval.Value
+        ' ProgressBar throws unless steininterval stays within 0 to 10.
+        steininterval.Value = main.steininterval.Value
         steinabbauzahl.Text = main.steinmenge.Text
 
     End Sub
@@ -67,14 +67,14 @@ Public Class steinmine
 
         If steinabbauzahl.Text >= "50" Then
             Dim parse_verfügbarearbeiter As Integer = Integer.Parse(anzahlarbeitersteinmine.Text)
-            Dim parse_steinmenge As Integer = Integer.Parse(main.goldmenge.Text)
+            Dim parse_steinmenge As Integer = Integer.Parse(main.steinmenge.Text)
             ' Integer.Parse needs a whole quotient and a nonzero worker count; 150 / 4 = 37.5
             ' throws.
             Dim produktion_g As Integer = Integer.Parse(parse_steinmenge / parse_verfügbarearbeiter)
             main.steinmenge.Text = produktion_g
         End If
-        main.mannarbeitstein.Text -= steinmannarbeitanzahl.Value
-        main.dorfmannanzahlmain.Text += steinmannarbeitanzahl.Value
+        main.mannarbeitstein.Text -= steinmannarbeitweganzahl.Value
+        main.dorfmannanzahlmain.Text += steinmannarbeitweganzahl.Value
 
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
         Me.Refresh()

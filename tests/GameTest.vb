@@ -45,6 +45,33 @@ Public MustInherit Class GameTest
         Throw New InvalidOperationException("timer never stopped")
     End Sub
 
+    ''' <summary>Clicks a control that has no PerformClick, such as a picture.</summary>
+    Protected Shared Sub Click(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action while a timer closes each message box that it opens, after the box's modal
+    ''' loop has run for a moment as a player's reading would; returns how many boxes were closed.
+    ''' </summary>
+    Protected Shared Function ClosingMessageBoxes(action As Action) As Integer
+        Dim closed = 0
+        Dim closer As New Timer With {.Interval = 150}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                        box.Close()
+                                        closed += 1
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Dispose()
+        End Try
+        Return closed
+    End Function
+
     Protected Function ReadData(name As String) As String
         Return File.ReadAllText(Path.Combine(Folder, "data", name))
     End Function
