@@ -77,8 +77,9 @@ Public Class loadgamescreen
             ' and the screen stays open with the timer running.
             If loadslot.Text = "Speicherslot 1" Then
                 ' Relative path, resolved against the current working directory rather than the
-                ' program folder.
-                If File.Exists("data\saves\slot1\savegame.ini") Then
+                ' program folder. Built with Path.Combine, since Mono's File.Exists does not map
+                ' backslashes even under MONO_IOMAP=all.
+                If File.Exists(Path.Combine("data", "saves", "slot1", "savegame.ini")) Then
                     Dim x As New IniFile
                     x.LoadFile("data\saves\slot1\savegame.ini")
 

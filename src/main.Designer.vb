@@ -1395,7 +1395,6 @@ Partial Class main
         Me.SpielSpeichernToolStripMenuItem1.Name = "SpielSpeichernToolStripMenuItem1"
         Me.SpielSpeichernToolStripMenuItem1.Size = New System.Drawing.Size(170, 38)
         Me.SpielSpeichernToolStripMenuItem1.Text = "Spiel Speichern"
-        Me.SpielSpeichernToolStripMenuItem1.Visible = False
         '
         'SpielLadenToolStripMenuItem1
         '
@@ -1404,7 +1403,6 @@ Partial Class main
         Me.SpielLadenToolStripMenuItem1.Name = "SpielLadenToolStripMenuItem1"
         Me.SpielLadenToolStripMenuItem1.Size = New System.Drawing.Size(170, 38)
         Me.SpielLadenToolStripMenuItem1.Text = "Spiel Laden"
-        Me.SpielLadenToolStripMenuItem1.Visible = False
         '
         'EinstellungenToolStripMenuItem1
         '
