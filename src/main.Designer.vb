@@ -1466,7 +1466,6 @@ Partial Class main
         Me.HandelToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.HandelToolStripMenuItem.Name = "HandelToolStripMenuItem"
         Me.HandelToolStripMenuItem.Size = New System.Drawing.Size(76, 68)
-        Me.HandelToolStripMenuItem.Visible = False
         '
         'SpielSpeichernToolStripMenuItem
         '

@@ -381,7 +381,9 @@ Public Class main
     End Sub
 
     Private Sub HandelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HandelToolStripMenuItem.Click
-
+        Dim handelfenster As New handelsfenster
+        handelsfenster.main = Me
+        handelsfenster.Show()
     End Sub
 
     Private Sub MilitärAktionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MilitärAktionToolStripMenuItem.Click
