@@ -8,7 +8,6 @@ Namespace Global.INILib
 
         Public Sub LoadFile(path As String)
             Dim data = New IniParser.FileIniDataParser().ReadFile(path, System.Text.Encoding.UTF8)
-            Sections.Clear()
             For Each sectionData In data.Sections
                 Dim section As New IniFileSection(Me, sectionData.SectionName)
                 For Each keyData In sectionData.Keys
@@ -33,23 +32,19 @@ Namespace Global.INILib
     End Class
 
     Public Class IniFileSection
-        Public ReadOnly Property Ini As IniFile
         Public ReadOnly Property Name As String
         Public ReadOnly Property KeyValues As New IniFileKeyValueCollection
 
         Public Sub New(ini As IniFile, name As String)
-            Me.Ini = ini
             Me.Name = name
         End Sub
     End Class
 
     Public Class IniFileKeyValuePair
-        Public ReadOnly Property Section As IniFileSection
         Public ReadOnly Property Key As String
         Public Property Value As String
 
         Public Sub New(section As IniFileSection, key As String, Optional value As String = "")
-            Me.Section = section
             Me.Key = key
             Me.Value = value
         End Sub
