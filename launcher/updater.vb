@@ -6,8 +6,13 @@ Public Class updater
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startgame.Click
         Dim Onlineversionint As Integer
         Dim Clientversionint As Integer
-        Onlineversionint = CInt(versionscheck.Text)
-        Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini"))
+        ' Versions such as "1.0.5" are read as whole numbers (105) whatever the user's culture.
+        Onlineversionint = CInt(versionscheck.Text.Replace(".", ""))
+        Try
+            Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini").Replace(".", ""))
+        Catch ex As IO.IOException
+            ' No version has been downloaded yet (the server was not reachable); Start needs none.
+        End Try
         If startgame.Text = "Start" Then
             Shell("War Legacy 2013.exe", AppWinStyle.MinimizedFocus, False)
             Me.Close()
@@ -41,11 +46,17 @@ Public Class updater
     End Sub
 
     Private Sub updater_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        My.Computer.Network.DownloadFile("http://belbevik.com/warlegacy/version", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini", "", "", False, 100000, True)
+        Try
+            My.Computer.Network.DownloadFile("http://belbevik.com/warlegacy/version", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini", "", "", False, 100000, True)
+        Catch ex As Net.WebException
+            ' Without the server the game can still be started.
+            check1.Text = "Der Update-Server ist nicht erreichbar."
+            Exit Sub
+        End Try
         Dim Onlineversionint As Integer
         Dim Clientversionint As Integer
-        Onlineversionint = CInt(versionscheck.Text)
-        Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini"))
+        Onlineversionint = CInt(versionscheck.Text.Replace(".", ""))
+        Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini").Replace(".", ""))
         If Clientversionint > Onlineversionint Then
             check1.Text = "Update verfügbar..."
             startgame.Text = "Updaten!"
@@ -53,6 +64,10 @@ Public Class updater
     End Sub
 
     Private Sub httpclient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles httpclient.DownloadFileCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("Es ist folgender Fehler aufgetreten:" & vbNewLine & e.Error.ToString, MsgBoxStyle.Critical, "Es ist ein Fehler aufgetreten!")
+            Exit Sub
+        End If
         MsgBox("Die Aktuelle Version der Anwendung wurde erfolgreich heruntergeladen! - Update wird Ausgeführt", MsgBoxStyle.Information, "ERFOLGREICH!")
         Shell(Pfad, AppWinStyle.MinimizedFocus, False)
         End

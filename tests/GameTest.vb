@@ -52,13 +52,15 @@ Public MustInherit Class GameTest
 
     ''' <summary>
     ''' Runs the action while a timer closes each message box that it opens, after the box's modal
-    ''' loop has run for a moment as a player's reading would; returns how many boxes were closed.
+    ''' loop has run for a moment as a player's reading would; returns how many boxes were closed
+    ''' and adds their titles to titles if given.
     ''' </summary>
-    Protected Shared Function ClosingMessageBoxes(action As Action) As Integer
+    Protected Shared Function ClosingMessageBoxes(action As Action, Optional titles As List(Of String) = Nothing) As Integer
         Dim closed = 0
         Dim closer As New Timer With {.Interval = 150}
         AddHandler closer.Tick, Sub()
                                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                        titles?.Add(box.Text)
                                         box.Close()
                                         closed += 1
                                     Next

@@ -88,11 +88,10 @@ Public Class LauncherTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub StartRunsTheGameFromTheCurrentFolderAndCloses()
+    ''' <summary>Clicks Start and checks that the launcher closed and started the game (ended here).</summary>
+    Private Sub StartGame(launcher As Form)
         Dim game = Path.Combine(Folder, "War Legacy 2013.exe")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "War Legacy 2013.exe"), game)
-        Dim launcher = OpenLauncher("1.0.5")
         Member(Of Button)(launcher, "startgame").PerformClick()
         Assert.True(launcher.IsDisposed)
 
@@ -100,6 +99,35 @@ Public Class LauncherTests
                                                      File.ReadAllText(Path.Combine(d, "cmdline")).Contains(game)).ToList()
         Assert.Single(started)
         Process.GetProcessById(CInt(Path.GetFileName(started(0)))).Kill()
+    End Sub
+
+    <Fact>
+    Public Sub StartRunsTheGameFromTheCurrentFolderAndCloses()
+        StartGame(OpenLauncher("1.0.5"))
+    End Sub
+
+    <Fact>
+    Public Sub VersionCheckWorksInAnyCultureAndStartWorksWithoutTheServer()
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Using launcher = OpenLauncher("1.0.6")
+            Assert.Equal("Updaten!", Member(Of Button)(launcher, "startgame").Text)
+        End Using
+
+        ' No version has been downloaded into this folder, and nothing listens on the proxy's port.
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Folder, "leer"))
+        Dim proxy = Environment.GetEnvironmentVariable("http_proxy")
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Environment.SetEnvironmentVariable("http_proxy", $"http://127.0.0.1:{CType(probe.LocalEndpoint, IPEndPoint).Port}")
+        probe.Stop()
+        Try
+            Dim launcher = OpenLauncher("1.0.6")
+            Assert.Equal("Der Update-Server ist nicht erreichbar.", Member(Of Label)(launcher, "check1").Text)
+            Assert.Equal("Start", Member(Of Button)(launcher, "startgame").Text)
+            StartGame(launcher)
+        Finally
+            Environment.SetEnvironmentVariable("http_proxy", proxy)
+        End Try
     End Sub
 
     <Fact>
@@ -120,5 +148,32 @@ Public Class LauncherTests
             Assert.Contains("MB von", Member(Of Label)(launcher, "Label1").Text)
             Assert.Equal(4 * 1024 * 1024, New FileInfo(Path.Combine(Folder, "wl106a.exe")).Length)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub FailedDownloadShowsTheErrorAndRunsNothing()
+        Dim patch = Path.Combine(server.Folder, "warlegacy", "patch", "wl106a.exe")
+        File.Move(patch, patch & ".weg")
+        Try
+            Using launcher = OpenLauncher("1.0.6")
+                Dim titles As New List(Of String)
+                ClosingMessageBoxes(
+                    Sub()
+                        Member(Of Button)(launcher, "startgame").PerformClick()
+                        Dim client = Member(Of WebClient)(launcher, "httpclient")
+                        Dim deadline = DateTime.Now.AddSeconds(30)
+                        Do While client.IsBusy AndAlso DateTime.Now < deadline
+                            Application.DoEvents()
+                            Thread.Sleep(10)
+                        Loop
+                        Application.DoEvents()
+                    End Sub, titles)
+                Assert.Equal({"Es ist ein Fehler aufgetreten!"}, titles)
+                Assert.False(launcher.IsDisposed)
+                Assert.Equal("Updaten!", Member(Of Button)(launcher, "startgame").Text)
+            End Using
+        Finally
+            File.Move(patch & ".weg", patch)
+        End Try
     End Sub
 End Class
