@@ -232,9 +232,9 @@ Public Class Console
 
         'Shows a Upgrade
         If commandline.Text = "vb_show_uni" Then
-            ' This text is not written to the log file, so the next tick replaces it with the file
-            ' contents.
+            ' This text is not written to the log file, so the reload is stopped to keep it shown.
             logbox.Text = "Building Universität" + vbCrLf + "You can now see it!"
+            Timer1.Stop()
             main.unianzahlmain.Show()
             main.unipicmain.Show()
 
@@ -243,6 +243,7 @@ Public Class Console
 
         If commandline.Text = "vb_hide_uni" Then
             logbox.Text = "Building Universität" + vbCrLf + "HIDE!"
+            Timer1.Stop()
             main.unianzahlmain.Hide()
             main.unipicmain.Hide()
 
@@ -282,8 +283,8 @@ Public Class Console
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        ' Throws if data\console.wal does not exist yet, i.e. before any command has been logged.
-        Dim myReader As New System.IO.StreamReader("data\console.wal")
+        ' Creates an empty data\console.wal if no command has been logged yet.
+        Dim myReader As New System.IO.StreamReader(File.Open("data\console.wal", FileMode.OpenOrCreate))
         logbox.Text = myReader.ReadToEnd
         myReader.Close()
         myReader.Dispose()

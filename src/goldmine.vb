@@ -55,11 +55,11 @@ Public Class goldmine
         main.mannarbeitgold.Text = main.mannarbeitgold.Text + goldmannarbeitanzahl.Value
         main.dorfmannanzahlmain.Text = main.dorfmannanzahlmain.Text - goldmannarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
-        ' This box is refreshed only by the timer, so it still holds the count from before this
-        ' click. For example, 2 workers and output 25 give 50.
-        Dim arbeiter As Integer = Integer.Parse(Me.anzahlarbeitergoldmine.Text)
+        ' main's count already holds this click's workers, and each worker yields 25, so the
+        ' output does not grow again on each assignment. For example, 2 workers give 50.
+        Dim arbeiter As Integer = Integer.Parse(Me.main.mannarbeitgold.Text)
         Dim minen As Integer = Integer.Parse(Me.main.goldmenge.Text)
-        Dim addition As Integer = Integer.Parse(arbeiter * minen)
+        Dim addition As Integer = Integer.Parse(arbeiter * 25)
         Me.main.goldmenge.Text = addition
         Refresh()
     End Sub
@@ -69,10 +69,11 @@ Public Class goldmine
     End Sub
 
     Private Sub goldmannarbeitweg_Click(sender As Object, e As EventArgs) Handles goldmannarbeitweg.Click
-        If goldabbauzahl.Text >= "50" Then
+        If Val(goldabbauzahl.Text) >= 50 AndAlso Val(anzahlarbeitergoldmine.Text) > 0 Then
             Dim arbeiter As Integer = Integer.Parse(Me.anzahlarbeitergoldmine.Text)
             Dim minen As Integer = Integer.Parse(Me.main.goldmenge.Text)
-            Dim addition As Integer = Integer.Parse(minen / arbeiter)
+            ' One worker's share for each worker who stays, and at least one share.
+            Dim addition As Integer = (minen \ arbeiter) * Math.Max(arbeiter - goldmannarbeitweganzahl.Value, 1)
 
             Me.main.goldmenge.Text = addition
         End If

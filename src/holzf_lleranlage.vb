@@ -57,23 +57,23 @@ Public Class holzfälleranlage
         main.weibarbeitholz.Text = CDbl(main.weibarbeitholz.Text) + holzweibarbeitanzahl.Value
         main.dorfweibanzahlmain.Text = CDbl(main.dorfweibanzahlmain.Text) - holzweibarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
-        Dim string1 As Integer = Integer.Parse(anzahlarbeiterholz.Text)
+        Dim string1 As Integer = Integer.Parse(main.weibarbeitholz.Text)
         Dim string2 As Integer = Integer.Parse(main.holzmenge.Text)
-        ' For example, 3 workers and 25 per worker give holzmenge 75.
-        Dim multiplay As Integer = Integer.Parse(string1 * string2)
+        ' Each worker yields 25, so the output does not grow again on each assignment. For
+        ' example, 3 workers give holzmenge 75.
+        Dim multiplay As Integer = Integer.Parse(string1 * 25)
         main.holzmenge.Text = multiplay
         Refresh()
     End Sub
 
     Private Sub holzweibarbeitweg_Click(sender As Object, e As EventArgs) Handles holzweibarbeitweg.Click
-        If holzabbauzahl.Text < "50" Then
+        If Val(holzabbauzahl.Text) < 50 OrElse Val(anzahlarbeiterholz.Text) = 0 Then
 
         Else
             Dim string3 As Integer = Integer.Parse(anzahlarbeiterholz.Text)
             Dim string4 As Integer = Integer.Parse(main.holzmenge.Text)
-            ' The / yields a Double. 100 / 4 parses as 25, but 100 / 3 or zero workers gives text
-            ' that Integer.Parse rejects.
-            Dim div As Integer = Integer.Parse(string4 / string3)
+            ' One worker's share for each worker who stays, and at least one share.
+            Dim div As Integer = (string4 \ string3) * Math.Max(string3 - holzweibarbeitweganzahl.Value, 1)
 
 
             main.holzmenge.Text = div

@@ -73,10 +73,9 @@ Public Class loadgamescreen
 
         ' Every read of the save happens in this single tick.
         If loadingprogress.Value = "99" Then
-            ' Only the exact text "Speicherslot 1" is acted on. Any other value does nothing here,
-            ' and the screen stays open with the timer running.
+            ' Only the exact text "Speicherslot 1" is loaded; any other value loads nothing.
             If loadslot.Text = "Speicherslot 1" Then
-                ' Relative path, resolved against the current working directory rather than the
+                ' Relative path, resolved against the working directory, which the start sets to the
                 ' program folder. Built with Path.Combine, since Mono's File.Exists does not map
                 ' backslashes even under MONO_IOMAP=all.
                 If File.Exists(Path.Combine("data", "saves", "slot1", "savegame.ini")) Then
@@ -438,12 +437,19 @@ Public Class loadgamescreen
                     main.logbox.SelectionStart = main.logbox.Text.Length
                     main.logbox.ScrollToCaret()
 
-                    ' Stopping the timer here is the only place it stops, and it keeps later ticks
-                    ' from pushing the bar past its maximum.
+                    ' Stopping the timer keeps later ticks from pushing the bar past its maximum.
                     Me.Close()
                     loadtimer.Stop()
 
                 End If
+            End If
+
+            ' Without a save in the chosen slot nothing is loaded, and the game goes on as it was.
+            If loadtimer.Enabled Then
+                loadtimer.Stop()
+                MessageBox.Show("In diesem Speicherslot ist kein Spielstand vorhanden!")
+                main.Show()
+                Me.Close()
             End If
 
         End If

@@ -50,15 +50,15 @@ Public Class mühle
 
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
 
-        Dim arbeitweiber As String = anzahlarbeitermühle.Text
+        Dim arbeitweiber As String = main.weibarbeitnahrung.Text
         Dim c As Integer = Integer.Parse(arbeitweiber)
 
         Dim rohnahrung As String = main.nahrungmenge.Text
         Dim d As Integer = Integer.Parse(rohnahrung)
 
-        ' anzahlarbeitermühle still holds the count from the last tick, before this assignment.
-        ' Example: 2 workers and 25 food give 50.
-        Dim calculate As Integer = Integer.Parse(c * d)
+        ' main's count already holds this assignment, and each woman yields 25, so the output
+        ' does not grow again on each assignment. Example: 2 workers give 50.
+        Dim calculate As Integer = Integer.Parse(c * 25)
 
         main.nahrungmenge.Text = calculate
 
@@ -66,7 +66,8 @@ Public Class mühle
     End Sub
 
     Private Sub nahrungweibarbeitweg_Click(sender As Object, e As EventArgs) Handles nahrungweibarbeitweg.Click
-        ' Output drops by 25 only from 50 up, so it never falls below 25; 75 becomes 50.
+        ' Output drops by 25 for each woman withdrawn, only from 50 up and never below 25; 75
+        ' becomes 50 for one woman.
         If Val(mühleabbauzahl.Text) >= 50 Then
             Dim arbeitweiber As String = anzahlarbeitermühle.Text
             Dim c As Integer = Integer.Parse(arbeitweiber)
@@ -74,7 +75,7 @@ Public Class mühle
             Dim rohnahrung As String = main.nahrungmenge.Text
             Dim d As Integer = Integer.Parse(rohnahrung)
 
-            Dim calculate As Integer = Integer.Parse(d - 25)
+            Dim calculate As Integer = Integer.Parse(Math.Max(d - 25 * nahrungweibarbeitweganzahl.Value, 25))
 
             main.nahrungmenge.Text = calculate
 

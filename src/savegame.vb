@@ -145,8 +145,8 @@ Public Class savegame
                 Ini.Sections.Add(Holzfälleranlageninfo)
                 Ini.Sections.Add(Steinmineninfo)
 
-				' A relative path resolves against the process's current working directory, not
-				' necessarily the executable's folder.
+				' A relative path resolves against the process's current working directory, which the
+				' start sets to the executable's folder.
 				Ini.Save("data\saves\slot1\savegame.ini")
 
 				' The confirmation appears before the log is written. If appending to the log

@@ -43,9 +43,10 @@ Public Class settings
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' This only switches effects off; checking the box again does not turn them back on here.
         If soundeffekt.Checked = False Then
             main.effektsound1.Enabled = False
+        Else
+            main.effektsound1.Enabled = True
         End If
         ' The slider keeps its default 0 to 10 range, so each step is ten player volume points;
         ' the designer value 4 gives 40.

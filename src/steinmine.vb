@@ -55,22 +55,22 @@ Public Class steinmine
         ' updated worker count.
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
         'productionsrechnung
-        Dim parse_verfügbarearbeiter As Integer = Integer.Parse(anzahlarbeitersteinmine.Text)
+        Dim parse_verfügbarearbeiter As Integer = Integer.Parse(main.mannarbeitstein.Text)
         Dim parse_steinabbauzahl As Integer = Integer.Parse(main.steinmenge.Text)
-        ' E.g. 3 workers × 25 stones gives 75.
-        Dim produktion_a As Integer = Integer.Parse(parse_verfügbarearbeiter * parse_steinabbauzahl)
+        ' Each worker yields 25, so the output does not grow again on each assignment. E.g. 3
+        ' workers × 25 stones gives 75.
+        Dim produktion_a As Integer = Integer.Parse(parse_verfügbarearbeiter * 25)
         main.steinmenge.Text = produktion_a
         Me.Refresh()
     End Sub
 
     Private Sub steinmannarbeitweg_Click(sender As System.Object, e As System.EventArgs) Handles steinmannarbeitweg.Click
 
-        If steinabbauzahl.Text >= "50" Then
+        If Val(steinabbauzahl.Text) >= 50 AndAlso Val(anzahlarbeitersteinmine.Text) > 0 Then
             Dim parse_verfügbarearbeiter As Integer = Integer.Parse(anzahlarbeitersteinmine.Text)
             Dim parse_steinmenge As Integer = Integer.Parse(main.steinmenge.Text)
-            ' Integer.Parse needs a whole quotient and a nonzero worker count; 150 / 4 = 37.5
-            ' throws.
-            Dim produktion_g As Integer = Integer.Parse(parse_steinmenge / parse_verfügbarearbeiter)
+            ' One worker's share for each worker who stays, and at least one share.
+            Dim produktion_g As Integer = (parse_steinmenge \ parse_verfügbarearbeiter) * Math.Max(parse_verfügbarearbeiter - steinmannarbeitweganzahl.Value, 1)
             main.steinmenge.Text = produktion_g
         End If
         main.mannarbeitstein.Text -= steinmannarbeitweganzahl.Value

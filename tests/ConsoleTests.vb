@@ -43,6 +43,11 @@ Public Class ConsoleTests
         Dim main = ShowMain()
         Dim console = OpenConsole(main)
 
+        ' Before any command has been logged the file may not exist.
+        IO.File.Delete(IO.Path.Combine(Folder, "data", "console.wal"))
+        Enter(console, "vb_unknown")
+        Assert.Equal("", console.logbox.Text)
+
         Enter(console, "vb_resourcetiming_show")
         Assert.True(main.nahrunginterval.Visible)
         Assert.True(main.weibarbeitholz.Visible)

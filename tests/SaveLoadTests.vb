@@ -95,4 +95,16 @@ Public Class SaveLoadTests
         Assert.Equal("50", Forms.steinmine.steinabbauzahl.Text)
         Assert.Contains("# Spiel wurde aus 'Speicherslot 1' geladen!", ReadData("logbox.wal"))
     End Sub
+
+    <Fact>
+    Public Sub LoadWithoutASaveSaysSoAndShowsMainAgain()
+        Dim main = ShowMain()
+        main.SpielLadenToolStripMenuItem1.PerformClick()
+        Forms.loadgame.gameload.PerformClick()
+        Dim screen = Forms.loadgamescreen
+        Assert.Equal(1, ClosingMessageBoxes(Sub() TickWhileEnabled(screen.loadtimer)))
+        Assert.True(screen.IsDisposed)
+        Assert.True(main.Visible)
+        Assert.Equal("300", main.geld.Text)
+    End Sub
 End Class

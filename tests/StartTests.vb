@@ -25,4 +25,25 @@ Public Class StartTests
         Assert.Contains("# Herzlich Willkommen bei War Legacy!", ReadData("logbox.wal"))
         Assert.Contains("# Herzlich Willkommen bei War Legacy!", main.logbox.Text)
     End Sub
+
+    <Fact>
+    Public Sub StartFromAnotherFolderFindsTheProgramsData()
+        ' A copy of the program beside the test's data folder, started from a folder without data.
+        For Each file In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory).Where(Function(f) f.EndsWith(".dll") OrElse f.Contains("War Legacy 2013.exe"))
+            IO.File.Copy(file, IO.Path.Combine(Folder, IO.Path.GetFileName(file)))
+        Next
+        Dim elsewhere = IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "anderswo")).FullName
+        Dim log = IO.Path.Combine(Folder, "data", "logbox.wal")
+        Using game = Process.Start(New ProcessStartInfo("mono", $"""{IO.Path.Combine(Folder, "War Legacy 2013.exe")}""") With {.UseShellExecute = False, .WorkingDirectory = elsewhere})
+            Try
+                Dim deadline = DateTime.Now.AddSeconds(60)
+                Do Until (IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains("Willkommen")) OrElse game.HasExited OrElse DateTime.Now > deadline
+                    Threading.Thread.Sleep(250)
+                Loop
+                Assert.Contains("# Herzlich Willkommen bei War Legacy!", ReadData("logbox.wal"))
+            Finally
+                If Not game.HasExited Then game.Kill()
+            End Try
+        End Using
+    End Sub
 End Class

@@ -45,9 +45,11 @@ Public Class VillagerTests
         main.goldmineabzahlmain.Text = "1"
         main.steinmineanzahlmain.Text = "1"
         main.holzanzahlmain.Text = "1"
-        main.dorfweibanzahlmain.Text = "4"
+        main.dorfweibanzahlmain.Text = "5"
         main.dorfmannanzahlmain.Text = "4"
 
+        ' Each worker yields 25: a second assignment does not multiply the output so far, and
+        ' withdrawing leaves 25 for each worker who stays. Outputs of 100 and more count as numbers.
         Click(main.mühlepicmain)
         Dim mühle = Forms.mühle
         Assert.Contains("Mühle", mühle.mühledesc.Text)
@@ -55,13 +57,17 @@ Public Class VillagerTests
         mühle.nahrungweibarbeitanzahl.Value = 2
         Assert.Equal(1, ClosingMessageBoxes(Sub() mühle.nahrungweibarbeitzuweisen.PerformClick()))
         Assert.Equal("2", main.weibarbeitnahrung.Text)
-        Assert.Equal("2", main.dorfweibanzahlmain.Text)
+        Assert.Equal("3", main.dorfweibanzahlmain.Text)
         Assert.Equal("50", main.nahrungmenge.Text)
         Tick(mühle.securetimer1)
-        mühle.nahrungweibarbeitweganzahl.Value = 1
+        mühle.nahrungweibarbeitanzahl.Value = 1
+        ClosingMessageBoxes(Sub() mühle.nahrungweibarbeitzuweisen.PerformClick())
+        Assert.Equal("75", main.nahrungmenge.Text)
+        Tick(mühle.securetimer1)
+        mühle.nahrungweibarbeitweganzahl.Value = 2
         ClosingMessageBoxes(Sub() mühle.nahrungweibarbeitweg.PerformClick())
         Assert.Equal("1", main.weibarbeitnahrung.Text)
-        Assert.Equal("3", main.dorfweibanzahlmain.Text)
+        Assert.Equal("4", main.dorfweibanzahlmain.Text)
         Assert.Equal("25", main.nahrungmenge.Text)
 
         Click(main.goldminepicmain)
@@ -73,10 +79,26 @@ Public Class VillagerTests
         Assert.Equal("2", main.mannarbeitgold.Text)
         Assert.Equal("2", main.dorfmannanzahlmain.Text)
         Tick(goldmine.securetimer1)
+        ClosingMessageBoxes(Sub() goldmine.goldmannarbeitzuweisen.PerformClick())
+        Assert.Equal("100", main.goldmenge.Text)
+        Tick(goldmine.securetimer1)
         goldmine.goldmannarbeitweganzahl.Value = 1
         ClosingMessageBoxes(Sub() goldmine.goldmannarbeitweg.PerformClick())
-        Assert.Equal("1", main.mannarbeitgold.Text)
-        Assert.Equal("3", main.dorfmannanzahlmain.Text)
+        Assert.Equal("3", main.mannarbeitgold.Text)
+        Assert.Equal("1", main.dorfmannanzahlmain.Text)
+        Assert.Equal("75", main.goldmenge.Text)
+
+        ' The work window moves workers without changing the output; with no worker left the mine
+        ' window has nothing to share out.
+        Click(main.dorfmannpicmain)
+        Dim mannarbeit = Forms.mannarbeit
+        Tick(mannarbeit.securetimer)
+        mannarbeit.goldmannarbeitweganzahl.Value = 3
+        ClosingMessageBoxes(Sub() mannarbeit.goldmannarbeitweg.PerformClick())
+        Tick(goldmine.securetimer1)
+        ClosingMessageBoxes(Sub() goldmine.goldmannarbeitweg.PerformClick())
+        Assert.Equal("0", main.mannarbeitgold.Text)
+        Assert.Equal("75", main.goldmenge.Text)
 
         Click(main.steinminepicmain)
         Dim steinmine = Forms.steinmine
@@ -85,14 +107,26 @@ Public Class VillagerTests
         steinmine.steinmannarbeitanzahl.Value = 2
         ClosingMessageBoxes(Sub() steinmine.steinmannarbeitzuweisen.PerformClick())
         Assert.Equal("2", main.mannarbeitstein.Text)
-        Assert.Equal("1", main.dorfmannanzahlmain.Text)
+        Assert.Equal("2", main.dorfmannanzahlmain.Text)
         Assert.Equal("50", main.steinmenge.Text)
+        Tick(steinmine.securetimer1)
+        ClosingMessageBoxes(Sub() steinmine.steinmannarbeitzuweisen.PerformClick())
+        Assert.Equal("100", main.steinmenge.Text)
         Tick(steinmine.securetimer1)
         steinmine.steinmannarbeitweganzahl.Value = 1
         ClosingMessageBoxes(Sub() steinmine.steinmannarbeitweg.PerformClick())
-        Assert.Equal("1", main.mannarbeitstein.Text)
-        Assert.Equal("2", main.dorfmannanzahlmain.Text)
-        Assert.Equal("25", main.steinmenge.Text)
+        Assert.Equal("3", main.mannarbeitstein.Text)
+        Assert.Equal("1", main.dorfmannanzahlmain.Text)
+        Assert.Equal("75", main.steinmenge.Text)
+
+        ' A fourth worker from the work window: 75 stones do not divide by 4.
+        Tick(mannarbeit.securetimer)
+        mannarbeit.steinmannarbeitanzahl.Value = 1
+        ClosingMessageBoxes(Sub() mannarbeit.steinmannarbeitzuweisen.PerformClick())
+        Tick(steinmine.securetimer1)
+        ClosingMessageBoxes(Sub() steinmine.steinmannarbeitweg.PerformClick())
+        Assert.Equal("3", main.mannarbeitstein.Text)
+        Assert.Equal("54", main.steinmenge.Text)
 
         main.steininterval.Value = 7
         Tick(steinmine.securetimer1)
@@ -105,14 +139,17 @@ Public Class VillagerTests
         holz.holzweibarbeitanzahl.Value = 2
         ClosingMessageBoxes(Sub() holz.holzweibarbeitzuweisen.PerformClick())
         Assert.Equal("2", main.weibarbeitholz.Text)
-        Assert.Equal("1", main.dorfweibanzahlmain.Text)
+        Assert.Equal("2", main.dorfweibanzahlmain.Text)
         Assert.Equal("50", main.holzmenge.Text)
+        Tick(holz.securetimer1)
+        ClosingMessageBoxes(Sub() holz.holzweibarbeitzuweisen.PerformClick())
+        Assert.Equal("100", main.holzmenge.Text)
         Tick(holz.securetimer1)
         holz.holzweibarbeitweganzahl.Value = 1
         ClosingMessageBoxes(Sub() holz.holzweibarbeitweg.PerformClick())
-        Assert.Equal("1", main.weibarbeitholz.Text)
-        Assert.Equal("2", main.dorfweibanzahlmain.Text)
-        Assert.Equal("25", main.holzmenge.Text)
+        Assert.Equal("3", main.weibarbeitholz.Text)
+        Assert.Equal("1", main.dorfweibanzahlmain.Text)
+        Assert.Equal("75", main.holzmenge.Text)
     End Sub
 
     <Fact>

@@ -24,6 +24,9 @@ Public Class WindowTests
         settings.Button1.PerformClick()
         Assert.Equal(70, main.bgmusic.settings.volume)
         Assert.False(main.effektsound1.Enabled)
+        settings.soundeffekt.Checked = True
+        settings.Button1.PerformClick()
+        Assert.True(main.effektsound1.Enabled)
 
         settings.ComboBox1.Text = "Track03"
         settings.Button2.PerformClick()
