@@ -19,48 +19,48 @@ Partial Public Class gebäude
         '###### Texte Laden #####
         Dim mühlereader As New StreamReader("data\resources\german\build\economy\muhle.wal")
         mühledesc.Text = mühlereader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        mühlereader.Close()
+        mühlereader.Dispose()
         '###### Texte Laden #####
         Dim goldminereader As New StreamReader("data\resources\german\build\economy\goldmine.wal")
         goldminedesc.Text = goldminereader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        goldminereader.Close()
+        goldminereader.Dispose()
         '###### Texte Laden #####
         Dim steinminereader As New StreamReader("data\resources\german\build\economy\stonemine.wal")
         steinminedesc.Text = steinminereader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        steinminereader.Close()
+        steinminereader.Dispose()
         '###### Texte Laden #####
         Dim holzreader As New StreamReader("data\resources\german\build\economy\wood.wal")
         holzdesc.Text = holzreader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        holzreader.Close()
+        holzreader.Dispose()
         '###### Texte Laden #####
         Dim kasernereader As New StreamReader("data\resources\german\build\military\kaserne.wal")
         kasernedesc.Text = kasernereader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        kasernereader.Close()
+        kasernereader.Dispose()
         '###### Texte Laden #####
         Dim maschinereader As New StreamReader("data\resources\german\build\military\machine.wal")
         maschinedesc.Text = maschinereader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        maschinereader.Close()
+        maschinereader.Dispose()
         '###### Texte Laden #####
         Dim airportreader As New StreamReader("data\resources\german\build\military\airport.wal")
         airportdesc.Text = airportreader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        airportreader.Close()
+        airportreader.Dispose()
         '###### Texte Laden #####
         Dim forschungreader As New StreamReader("data\resources\german\build\social\forschung.wal")
         forschungdesc.Text = forschungreader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        forschungreader.Close()
+        forschungreader.Dispose()
         '###### Texte Laden #####
         Dim unireader As New StreamReader("data\resources\german\build\social\uni.wal")
         unidesc.Text = unireader.ReadToEnd
-        wohnhausreader.Close()
-        wohnhausreader.Dispose()
+        unireader.Close()
+        unireader.Dispose()
         '###### Texte Laden #####
     End Sub
 
@@ -135,7 +135,8 @@ Partial Public Class gebäude
 
     ''' <summary>
     ''' The button text is the state. "Bauen" means idle and a click charges and starts the build.
-    ''' "Abbruch" means running and a click refunds and resets it.
+    ''' "Abbruch" means running and a click refunds and resets it. Until the first tick shows
+    ''' "Abbruch", a further click starts nothing.
     ''' </summary>
     Private Sub wohnhausbau_Click(sender As System.Object, e As System.EventArgs) Handles wohnhausbau.Click
         Dim logboxft = "data\logbox.wal"
@@ -157,7 +158,7 @@ Partial Public Class gebäude
         main.logbox.ScrollToCaret()
         '##########################################################################################################
 
-        If wohnhausbau.Text = "Bauen" Then
+        If wohnhausbau.Text = "Bauen" AndAlso Not wohnhaustimer.Enabled Then
 
             main.effektsound1.URL = "data/effekt/build1.mp3"
             ' Charges exactly what the enable check requires, and the cancel branch refunds the
@@ -276,7 +277,7 @@ Partial Public Class gebäude
         main.logbox.ScrollToCaret()
         '##########################################################################################################
 
-        If mühlebau.Text = "Bauen" Then
+        If mühlebau.Text = "Bauen" AndAlso Not mühletimer.Enabled Then
 
             main.effektsound1.URL = "data/effekt/build1.mp3"
             main.holz.Text = main.holz.Text - 100
@@ -388,7 +389,7 @@ Partial Public Class gebäude
         main.logbox.ScrollToCaret()
         '##########################################################################################################
 
-        If goldminebau.Text = "Bauen" Then
+        If goldminebau.Text = "Bauen" AndAlso Not goldminetimer.Enabled Then
 
             main.effektsound1.URL = "data/effekt/build1.mp3"
             ' The gold mine costs 84 money, 25 wood and 54 stone, the same amounts its enable

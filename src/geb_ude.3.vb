@@ -102,7 +102,7 @@ Partial Public Class gebäude
         Main.logbox.ScrollToCaret()
         ' Start costs 56 wood, 72 gold and 12 stone. The cancel branch refunds exactly these
         ' amounts, so change both branches together.
-        If steinminebau.Text = "Bauen" Then
+        If steinminebau.Text = "Bauen" AndAlso Not steinminetimer.Enabled Then
             Main.effektsound1.URL = "data/effekt/build1.mp3"
             Main.holz.Text = Main.holz.Text - 56
             Main.geld.Text = Main.geld.Text - 72
@@ -207,7 +207,7 @@ Partial Public Class gebäude
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
         ' Start costs 120 wood and 19 gold. The cancel branch refunds the same amounts.
-        If holzbau.Text = "Bauen" Then
+        If holzbau.Text = "Bauen" AndAlso Not holztimer.Enabled Then
             Main.effektsound1.URL = "data/effekt/build1.mp3"
             Main.holz.Text = Main.holz.Text - 120
             Main.geld.Text = Main.geld.Text - 19
@@ -322,7 +322,7 @@ Partial Public Class gebäude
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
         ' Start costs 74 wood, 120 gold and 86 stone. The refund below mirrors these amounts.
-        If kasernebau.Text = "Bauen" Then
+        If kasernebau.Text = "Bauen" AndAlso Not kasernetimer.Enabled Then
             Main.effektsound1.URL = "data/effekt/build1.mp3"
             Main.holz.Text = Main.holz.Text - 74
             Main.geld.Text = Main.geld.Text - 120
@@ -431,7 +431,7 @@ Partial Public Class gebäude
         Main.logbox.ScrollToCaret()
         ' Start costs 310 gold and 198 stone, with no wood. The refund below mirrors these
         ' amounts.
-        If forschungbau.Text = "Bauen" Then
+        If forschungbau.Text = "Bauen" AndAlso Not forschungtimer.Enabled Then
             Main.effektsound1.URL = "data/effekt/build1.mp3"
             Main.geld.Text = Main.geld.Text - 310
             Main.stein.Text = Main.stein.Text - 198

@@ -25,7 +25,7 @@ Partial Public Class gebäude
         main.logbox.ScrollToCaret()
         '--------------------------------
 
-        If unibau.Text = "Bauen" Then
+        If unibau.Text = "Bauen" AndAlso Not unitimer.Enabled Then
             main.effektsound1.URL = "data/effekt/build1.mp3"
             'Resourcenminus
             '--------------

@@ -37,9 +37,10 @@ Public Class wohnhaus
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
 
-        ' The button text is the training state: "Bauen" means idle and "Abbruch" means running.
-        ' Costs are taken at start and given back in full on cancel.
-        If dorfweibbau.Text = "Bauen" Then
+        ' The button text is the training state: "Bauen" means idle and "Abbruch" means running;
+        ' until the first tick shows "Abbruch", a further click starts nothing. Costs are taken at
+        ' start and given back in full on cancel.
+        If dorfweibbau.Text = "Bauen" AndAlso Not Me.weibtimer.Enabled Then
             ' The Text values are converted to numbers and back to strings. Non-numeric text
             ' throws InvalidCastException.
             main.geld.Text -= 49
@@ -127,7 +128,7 @@ Public Class wohnhaus
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
 
-        If dorfmannbau.Text = "Bauen" Then
+        If dorfmannbau.Text = "Bauen" AndAlso Not Me.manntimer.Enabled Then
             main.geld.Text -= 49
             main.nahrung.Text -= 52
             Me.manntimer.Interval = "100"

@@ -16,6 +16,8 @@ Public Class BuildingsTests
         Assert.True(gebäude.Visible)
         Assert.Contains("Wohnhaus", gebäude.wohnhausdesc.Text)
 
+        ' A double click, both before the first tick: one build, charged once.
+        gebäude.wohnhausbau.PerformClick()
         gebäude.wohnhausbau.PerformClick()
         Assert.Equal("251", main.geld.Text)
         Assert.Equal("444", main.holz.Text)
@@ -97,6 +99,7 @@ Public Class BuildingsTests
             (gebäude.TabPage3, gebäude.unibau, gebäude.unitimer, gebäude.unianzahl, main.unianzahlmain, CType(main.unibutton, Control))}
         For Each build In builds
             gebäude.TabControl1.SelectedTab = build.Item1
+            build.Item2.PerformClick()
             build.Item2.PerformClick()
             Tick(build.Item3, 100)
             Assert.False(build.Item3.Enabled, build.Item2.Name)

@@ -9,6 +9,8 @@ Public Class VillagerTests
         Dim wohnhaus = Forms.wohnhaus
         Tick(wohnhaus.securtimer)
 
+        ' A double click, both before the first tick: one villager, charged once.
+        wohnhaus.dorfweibbau.PerformClick()
         wohnhaus.dorfweibbau.PerformClick()
         Assert.Equal("251", main.geld.Text)
         Assert.Equal("478", main.nahrung.Text)
@@ -19,6 +21,7 @@ Public Class VillagerTests
         Assert.Equal("3", main.dorfweibanzahlmain.Text)
         Assert.Contains("# Weiblicher Dorfbewohner erschaffen", ReadData("logbox.wal"))
 
+        wohnhaus.dorfmannbau.PerformClick()
         wohnhaus.dorfmannbau.PerformClick()
         Assert.Equal("202", main.geld.Text)
         Assert.Equal("426", main.nahrung.Text)
