@@ -58,7 +58,6 @@ Public Class goldmine
         ' main's count already holds this click's workers, and each worker yields 25, so the
         ' output does not grow again on each assignment. For example, 2 workers give 50.
         Dim arbeiter As Integer = Integer.Parse(Me.main.mannarbeitgold.Text)
-        Dim minen As Integer = Integer.Parse(Me.main.goldmenge.Text)
         Dim addition As Integer = Integer.Parse(arbeiter * 25)
         Me.main.goldmenge.Text = addition
         Refresh()

@@ -58,7 +58,6 @@ Public Class holzfälleranlage
         main.dorfweibanzahlmain.Text = CDbl(main.dorfweibanzahlmain.Text) - holzweibarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
         Dim string1 As Integer = Integer.Parse(main.weibarbeitholz.Text)
-        Dim string2 As Integer = Integer.Parse(main.holzmenge.Text)
         ' Each worker yields 25, so the output does not grow again on each assignment. For
         ' example, 3 workers give holzmenge 75.
         Dim multiplay As Integer = Integer.Parse(string1 * 25)

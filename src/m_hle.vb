@@ -53,9 +53,6 @@ Public Class mühle
         Dim arbeitweiber As String = main.weibarbeitnahrung.Text
         Dim c As Integer = Integer.Parse(arbeitweiber)
 
-        Dim rohnahrung As String = main.nahrungmenge.Text
-        Dim d As Integer = Integer.Parse(rohnahrung)
-
         ' main's count already holds this assignment, and each woman yields 25, so the output
         ' does not grow again on each assignment. Example: 2 workers give 50.
         Dim calculate As Integer = Integer.Parse(c * 25)

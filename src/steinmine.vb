@@ -51,12 +51,9 @@ Public Class steinmine
         main.mannarbeitstein.Text += steinmannarbeitanzahl.Value
         'Abzug der Dorfbewohner die in der Arbeit sind
         main.dorfmannanzahlmain.Text -= steinmannarbeitanzahl.Value
-        ' The message box's modal loop lets the timer tick, so the parse below normally sees the
-        ' updated worker count.
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
         'productionsrechnung
         Dim parse_verfügbarearbeiter As Integer = Integer.Parse(main.mannarbeitstein.Text)
-        Dim parse_steinabbauzahl As Integer = Integer.Parse(main.steinmenge.Text)
         ' Each worker yields 25, so the output does not grow again on each assignment. E.g. 3
         ' workers × 25 stones gives 75.
         Dim produktion_a As Integer = Integer.Parse(parse_verfügbarearbeiter * 25)
