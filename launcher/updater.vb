@@ -3,7 +3,7 @@ Public Class updater
     Private WithEvents httpclient As Net.WebClient
     Private Pfad As String = Nothing
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startgame.Click
+    Private Sub startgame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startgame.Click
         Dim Onlineversionint As Integer
         Dim Clientversionint As Integer
         ' Versions such as "1.0.5" are read as whole numbers (105) whatever the user's culture.

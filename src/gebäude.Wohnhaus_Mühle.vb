@@ -126,7 +126,7 @@ Partial Public Class gebäude
 
     End Sub
 
-    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles gebäudeclose.Click
+    Private Sub gebäudeclose_Click(sender As System.Object, e As System.EventArgs) Handles gebäudeclose.Click
         ' Hide keeps this form and its timers alive, so started builds go on progressing while the
         ' window is not shown.
         main.effektsound1.URL = "data/effekt/button04.mp3"

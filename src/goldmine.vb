@@ -17,7 +17,7 @@ Public Class goldmine
         datei.Dispose()
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles goldminedesc.TextChanged
+    Private Sub goldminedesc_TextChanged(sender As Object, e As EventArgs) Handles goldminedesc.TextChanged
 
     End Sub
 

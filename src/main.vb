@@ -63,7 +63,7 @@ Public Class main
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles forschungbutton.Click
+    Private Sub forschungbutton_Click(sender As Object, e As EventArgs) Handles forschungbutton.Click
         effektsound1.URL = "data/effekt/button01.mp3"
         Dim forschungfenster As New forschung
         forschung.main = Me
@@ -74,7 +74,7 @@ Public Class main
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles kasernebutton.Click
+    Private Sub kasernebutton_Click(sender As Object, e As EventArgs) Handles kasernebutton.Click
         effektsound1.URL = "data/effekt/button01.mp3"
         Dim kaserneoberfläche As New kaserne
         kaserne.main = Me
@@ -492,11 +492,11 @@ Public Class main
         about.Show()
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         effektsound1.URL = "data/effekt/button01.mp3"
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles unibutton.Click
+    Private Sub unibutton_Click(sender As Object, e As EventArgs) Handles unibutton.Click
         effektsound1.URL = "data/effekt/button01.mp3"
     End Sub
 

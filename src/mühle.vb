@@ -13,7 +13,7 @@ Public Class mühle
         mühledesc.Dispose()
     End Sub
 
-    Private Sub goldmineclose_Click(sender As Object, e As EventArgs) Handles mühleclose.Click
+    Private Sub mühleclose_Click(sender As Object, e As EventArgs) Handles mühleclose.Click
         ' Hiding keeps the instance and its timer alive; with no control box this button is the
         ' only way out.
         Me.Hide()

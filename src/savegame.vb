@@ -12,7 +12,7 @@ Public Class savegame
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gamesave.Click
+    Private Sub gamesave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gamesave.Click
 
         ' Only a completely empty name is rejected; a name of spaces passes and is stored as it
         ' is.

@@ -27,10 +27,7 @@ Public Class settings
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles ansichtoption, not the music ComboBox1.
-    ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ansichtoption.SelectedIndexChanged
+    Private Sub ansichtoption_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ansichtoption.SelectedIndexChanged
 
     End Sub
 
