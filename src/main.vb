@@ -57,7 +57,6 @@ Public Class main
         ' Show acts on the default instance reached through the class name. While that window is
         ' open, another click reuses it instead of opening a second copy. The other window
         ' handlers follow the same pattern.
-        Dim maingebäude As New gebäude
         gebäude.main = Me
         gebäude.Show()
 
@@ -65,7 +64,6 @@ Public Class main
 
     Private Sub forschungbutton_Click(sender As Object, e As EventArgs) Handles forschungbutton.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim forschungfenster As New forschung
         forschung.main = Me
         forschung.Show()
     End Sub
@@ -76,7 +74,6 @@ Public Class main
 
     Private Sub kasernebutton_Click(sender As Object, e As EventArgs) Handles kasernebutton.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim kaserneoberfläche As New kaserne
         kaserne.main = Me
         kaserne.Show()
 
@@ -84,14 +81,12 @@ Public Class main
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim fabrikfenster As New fabrik
         fabrik.main = Me
         fabrik.Show()
     End Sub
 
     Private Sub wohnhauspicmain_Click(sender As Object, e As EventArgs) Handles wohnhauspicmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim hausoberfläche As New wohnhaus
         wohnhaus.main = Me
         wohnhaus.Show()
 
@@ -100,14 +95,12 @@ Public Class main
 
     Private Sub wohnhausanzahlmain_Click(sender As Object, e As EventArgs) Handles wohnhausanzahlmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim gebäudefenster As New gebäude
         gebäude.main = Me
         gebäude.Show()
     End Sub
 
     Private Sub wohnhausstatusmain_Click(sender As Object, e As EventArgs) Handles wohnhausstatusmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim gebäudefenster As New gebäude
         gebäude.main = Me
         gebäude.Show()
     End Sub
@@ -371,7 +364,6 @@ Public Class main
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs)
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim kaserneoberfläche As New kaserne
         kaserne.main = Me
         kaserne.Show()
     End Sub
@@ -381,7 +373,6 @@ Public Class main
     End Sub
 
     Private Sub HandelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HandelToolStripMenuItem.Click
-        Dim handelfenster As New handelsfenster
         handelsfenster.main = Me
         handelsfenster.Show()
     End Sub
@@ -396,7 +387,6 @@ Public Class main
 
     Private Sub dorfweibpicmain_Click(sender As Object, e As EventArgs) Handles dorfweibpicmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim weibarbeitfenster As New weibarbeit
         weibarbeit.main = Me
         weibarbeit.Show()
     End Sub
@@ -407,7 +397,6 @@ Public Class main
 
     Private Sub dorfmannpicmain_Click(sender As Object, e As EventArgs) Handles dorfmannpicmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim mannarbeitfenster As New mannarbeit
         mannarbeit.main = Me
         mannarbeit.Show()
     End Sub
@@ -422,7 +411,6 @@ Public Class main
     End Sub
 
     Private Sub SpielSpeichernToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SpielSpeichernToolStripMenuItem1.Click
-        Dim savegamemain As New savegame
         savegame.main = Me
         savegame.Show()
     End Sub
@@ -462,32 +450,27 @@ Public Class main
     End Sub
 
     Private Sub EinstellungenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EinstellungenToolStripMenuItem.Click
-        Dim settingsfenster As New settings
         settings.main = Me
         settings.Show()
     End Sub
 
     Private Sub ConsoleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ConsoleToolStripMenuItem.Click
-        Dim consolfenster As New Console
         Console.main = Me
         Console.Show()
     End Sub
 
     Private Sub EinstellungenToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles EinstellungenToolStripMenuItem1.Click
-        Dim settingsfenster As New settings
         settings.main = Me
         settings.Show()
     End Sub
 
     Private Sub HilfeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HilfeToolStripMenuItem.Click
-        Dim helpfenster As New help
         help.main = Me
         help.Show()
 
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim aboutfenster As New about
         about.main = Me
         about.Show()
     End Sub
@@ -502,7 +485,6 @@ Public Class main
 
     Private Sub goldminepicmain_Click(sender As Object, e As EventArgs) Handles goldminepicmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim goldminefenster As New goldmine
         goldmine.main = Me
 
         goldmine.Show()
@@ -523,7 +505,6 @@ Public Class main
 
     Private Sub mühlepicmain_Click(sender As Object, e As EventArgs) Handles mühlepicmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim mühlenfenster As New mühle
         mühle.main = Me
         mühle.Show()
 
@@ -531,14 +512,12 @@ Public Class main
 
     Private Sub steinminepicmain_Click(sender As Object, e As EventArgs) Handles steinminepicmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim steinminenfenser As New steinmine
         steinmine.main = Me
         steinmine.Show()
     End Sub
 
     Private Sub holzpicmain_Click(sender As Object, e As EventArgs) Handles holzpicmain.Click
         effektsound1.URL = "data/effekt/button01.mp3"
-        Dim holzfällerfenster As New holzfälleranlage
         holzfälleranlage.main = Me
         holzfälleranlage.Show()
     End Sub
