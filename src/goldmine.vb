@@ -58,8 +58,7 @@ Public Class goldmine
         ' main's count already holds this click's workers, and each worker yields 25, so the
         ' output does not grow again on each assignment. For example, 2 workers give 50.
         Dim arbeiter As Integer = Integer.Parse(Me.main.mannarbeitgold.Text)
-        Dim addition As Integer = Integer.Parse(arbeiter * 25)
-        Me.main.goldmenge.Text = addition
+        Me.main.goldmenge.Text = arbeiter * 25
         Refresh()
     End Sub
 
@@ -70,11 +69,9 @@ Public Class goldmine
     Private Sub goldmannarbeitweg_Click(sender As Object, e As EventArgs) Handles goldmannarbeitweg.Click
         If Val(goldabbauzahl.Text) >= 50 AndAlso Val(anzahlarbeitergoldmine.Text) > 0 Then
             Dim arbeiter As Integer = Integer.Parse(Me.anzahlarbeitergoldmine.Text)
-            Dim minen As Integer = Integer.Parse(Me.main.goldmenge.Text)
+            Dim menge As Integer = Integer.Parse(Me.main.goldmenge.Text)
             ' One worker's share for each worker who stays, and at least one share.
-            Dim addition As Integer = (minen \ arbeiter) * Math.Max(arbeiter - goldmannarbeitweganzahl.Value, 1)
-
-            Me.main.goldmenge.Text = addition
+            Me.main.goldmenge.Text = (menge \ arbeiter) * Math.Max(arbeiter - goldmannarbeitweganzahl.Value, 1)
         End If
 
         main.mannarbeitgold.Text = main.mannarbeitgold.Text - goldmannarbeitweganzahl.Value

@@ -54,14 +54,13 @@ Public Class holzfälleranlage
     End Sub
 
     Private Sub holzweibarbeitzuweisen_Click(sender As Object, e As EventArgs) Handles holzweibarbeitzuweisen.Click
-        main.weibarbeitholz.Text = CDbl(main.weibarbeitholz.Text) + holzweibarbeitanzahl.Value
-        main.dorfweibanzahlmain.Text = CDbl(main.dorfweibanzahlmain.Text) - holzweibarbeitanzahl.Value
+        main.weibarbeitholz.Text = main.weibarbeitholz.Text + holzweibarbeitanzahl.Value
+        main.dorfweibanzahlmain.Text = main.dorfweibanzahlmain.Text - holzweibarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
-        Dim string1 As Integer = Integer.Parse(main.weibarbeitholz.Text)
+        Dim arbeiter As Integer = Integer.Parse(main.weibarbeitholz.Text)
         ' Each worker yields 25, so the output does not grow again on each assignment. For
         ' example, 3 workers give holzmenge 75.
-        Dim multiplay As Integer = Integer.Parse(string1 * 25)
-        main.holzmenge.Text = multiplay
+        main.holzmenge.Text = arbeiter * 25
         Refresh()
     End Sub
 
@@ -69,19 +68,16 @@ Public Class holzfälleranlage
         If Val(holzabbauzahl.Text) < 50 OrElse Val(anzahlarbeiterholz.Text) = 0 Then
 
         Else
-            Dim string3 As Integer = Integer.Parse(anzahlarbeiterholz.Text)
-            Dim string4 As Integer = Integer.Parse(main.holzmenge.Text)
+            Dim arbeiter As Integer = Integer.Parse(anzahlarbeiterholz.Text)
+            Dim menge As Integer = Integer.Parse(main.holzmenge.Text)
             ' One worker's share for each worker who stays, and at least one share.
-            Dim div As Integer = (string4 \ string3) * Math.Max(string3 - holzweibarbeitweganzahl.Value, 1)
-
-
-            main.holzmenge.Text = div
+            main.holzmenge.Text = (menge \ arbeiter) * Math.Max(arbeiter - holzweibarbeitweganzahl.Value, 1)
         End If
 
         ' The timer keeps holzweibarbeitweganzahl.Maximum at the current worker count, which
         ' bounds this subtraction.
-        main.weibarbeitholz.Text = CDbl(main.weibarbeitholz.Text) - holzweibarbeitweganzahl.Value
-        main.dorfweibanzahlmain.Text = CDbl(main.dorfweibanzahlmain.Text) + holzweibarbeitweganzahl.Value
+        main.weibarbeitholz.Text = main.weibarbeitholz.Text - holzweibarbeitweganzahl.Value
+        main.dorfweibanzahlmain.Text = main.dorfweibanzahlmain.Text + holzweibarbeitweganzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
         Refresh()
 

@@ -216,14 +216,12 @@ Public Class main
         ' without changing the bar or the total.
         Dim zahl1 As Integer = Integer.Parse(nahrung.Text)
         Dim zahl As Integer = Integer.Parse(nahrungmenge.Text)
-        Dim z As Integer
-        z = Integer.Parse(zahl)
         ' The bar has Maximum 10 and is reset to 0 below once it reaches 10, so this increment
         ' stays within range.
         nahrunginterval.Value = nahrunginterval.Value + 1
         If nahrunginterval.Value = "10" Then
             ' Example: nahrung 500 and nahrungmenge 25 give 525 on the tenth tick.
-            nahrung.Text = zahl1 + z
+            nahrung.Text = zahl1 + zahl
         End If
 
         If nahrunginterval.Value = "10" Then
@@ -259,11 +257,9 @@ Public Class main
     Private Sub goldtimer_Tick(sender As Object, e As EventArgs) Handles goldtimer.Tick
         Dim zahl1 As Integer = Integer.Parse(geld.Text)
         Dim zahl As Integer = Integer.Parse(goldmenge.Text)
-        Dim z As Integer
-        z = Integer.Parse(zahl)
         goldinterval.Value = goldinterval.Value + 1
         If goldinterval.Value = "10" Then
-            geld.Text = zahl1 + z
+            geld.Text = zahl1 + zahl
         End If
 
 
@@ -296,11 +292,9 @@ Public Class main
     Private Sub steintimer_Tick(sender As Object, e As EventArgs) Handles steintimer.Tick
         Dim zahl1 As Integer = Integer.Parse(stein.Text)
         Dim zahl As Integer = Integer.Parse(steinmenge.Text)
-        Dim z As Integer
-        z = Integer.Parse(zahl)
         steininterval.Value = steininterval.Value + 1
         If steininterval.Value = "10" Then
-            stein.Text = zahl1 + z
+            stein.Text = zahl1 + zahl
         End If
 
         If steininterval.Value = "10" Then
@@ -332,11 +326,9 @@ Public Class main
     Private Sub holztimer1_Tick(sender As Object, e As EventArgs) Handles holztimer1.Tick
         Dim zahl1 As Integer = Integer.Parse(holz.Text)
         Dim zahl As Integer = Integer.Parse(holzmenge.Text)
-        Dim z As Integer
-        z = Integer.Parse(zahl)
         holzinterval.Value = holzinterval.Value + 1
         If holzinterval.Value = "10" Then
-            holz.Text = zahl1 + z
+            holz.Text = zahl1 + zahl
         End If
 
         If holzinterval.Value = "10" Then

@@ -14,14 +14,14 @@ Public Class mannarbeit
     End Sub
     Private Sub goldmannarbeitzuweisen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles goldmannarbeitzuweisen.Click
         ' The text is converted to a number before adding, so the counter must hold numeric text.
-        main.mannarbeitgold.Text += Convert.ToDouble(goldmannarbeitanzahl.Value)
-        main.dorfmannanzahlmain.Text -= Convert.ToDouble(goldmannarbeitanzahl.Value)
+        main.mannarbeitgold.Text += goldmannarbeitanzahl.Value
+        main.dorfmannanzahlmain.Text -= goldmannarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
     End Sub
 
     Private Sub goldmannarbeitweg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles goldmannarbeitweg.Click
-        main.mannarbeitgold.Text -= Convert.ToDouble(goldmannarbeitweganzahl.Value)
-        main.dorfmannanzahlmain.Text += Convert.ToDouble(goldmannarbeitweganzahl.Value)
+        main.mannarbeitgold.Text -= goldmannarbeitweganzahl.Value
+        main.dorfmannanzahlmain.Text += goldmannarbeitweganzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
     End Sub
 
@@ -49,14 +49,14 @@ Public Class mannarbeit
     End Sub
 
     Private Sub steinmannarbeitzuweisen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles steinmannarbeitzuweisen.Click
-        main.mannarbeitstein.Text += Convert.ToDouble(steinmannarbeitanzahl.Value)
-        main.dorfmannanzahlmain.Text -= Convert.ToDouble(steinmannarbeitanzahl.Value)
+        main.mannarbeitstein.Text += steinmannarbeitanzahl.Value
+        main.dorfmannanzahlmain.Text -= steinmannarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
     End Sub
 
     Private Sub steinmannarbeitweg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles steinmannarbeitweg.Click
-        main.mannarbeitstein.Text -= Convert.ToDouble(steinmannarbeitweganzahl.Value)
-        main.dorfmannanzahlmain.Text += Convert.ToDouble(steinmannarbeitweganzahl.Value)
+        main.mannarbeitstein.Text -= steinmannarbeitweganzahl.Value
+        main.dorfmannanzahlmain.Text += steinmannarbeitweganzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
     End Sub
 End Class

@@ -50,14 +50,11 @@ Public Class mühle
 
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
 
-        Dim arbeitweiber As String = main.weibarbeitnahrung.Text
-        Dim c As Integer = Integer.Parse(arbeitweiber)
+        Dim arbeiter As Integer = Integer.Parse(main.weibarbeitnahrung.Text)
 
         ' main's count already holds this assignment, and each woman yields 25, so the output
         ' does not grow again on each assignment. Example: 2 workers give 50.
-        Dim calculate As Integer = Integer.Parse(c * 25)
-
-        main.nahrungmenge.Text = calculate
+        main.nahrungmenge.Text = arbeiter * 25
 
         Me.Refresh()
     End Sub
@@ -66,15 +63,9 @@ Public Class mühle
         ' Output drops by 25 for each woman withdrawn, only from 50 up and never below 25; 75
         ' becomes 50 for one woman.
         If Val(mühleabbauzahl.Text) >= 50 Then
-            Dim arbeitweiber As String = anzahlarbeitermühle.Text
-            Dim c As Integer = Integer.Parse(arbeitweiber)
+            Dim menge As Integer = Integer.Parse(main.nahrungmenge.Text)
 
-            Dim rohnahrung As String = main.nahrungmenge.Text
-            Dim d As Integer = Integer.Parse(rohnahrung)
-
-            Dim calculate As Integer = Integer.Parse(Math.Max(d - 25 * nahrungweibarbeitweganzahl.Value, 25))
-
-            main.nahrungmenge.Text = calculate
+            main.nahrungmenge.Text = Math.Max(menge - 25 * nahrungweibarbeitweganzahl.Value, 25)
 
         End If
         

@@ -53,22 +53,20 @@ Public Class steinmine
         main.dorfmannanzahlmain.Text -= steinmannarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
         'productionsrechnung
-        Dim parse_verfügbarearbeiter As Integer = Integer.Parse(main.mannarbeitstein.Text)
+        Dim arbeiter As Integer = Integer.Parse(main.mannarbeitstein.Text)
         ' Each worker yields 25, so the output does not grow again on each assignment. E.g. 3
         ' workers × 25 stones gives 75.
-        Dim produktion_a As Integer = Integer.Parse(parse_verfügbarearbeiter * 25)
-        main.steinmenge.Text = produktion_a
+        main.steinmenge.Text = arbeiter * 25
         Me.Refresh()
     End Sub
 
     Private Sub steinmannarbeitweg_Click(sender As System.Object, e As System.EventArgs) Handles steinmannarbeitweg.Click
 
         If Val(steinabbauzahl.Text) >= 50 AndAlso Val(anzahlarbeitersteinmine.Text) > 0 Then
-            Dim parse_verfügbarearbeiter As Integer = Integer.Parse(anzahlarbeitersteinmine.Text)
-            Dim parse_steinmenge As Integer = Integer.Parse(main.steinmenge.Text)
+            Dim arbeiter As Integer = Integer.Parse(anzahlarbeitersteinmine.Text)
+            Dim menge As Integer = Integer.Parse(main.steinmenge.Text)
             ' One worker's share for each worker who stays, and at least one share.
-            Dim produktion_g As Integer = (parse_steinmenge \ parse_verfügbarearbeiter) * Math.Max(parse_verfügbarearbeiter - steinmannarbeitweganzahl.Value, 1)
-            main.steinmenge.Text = produktion_g
+            main.steinmenge.Text = (menge \ arbeiter) * Math.Max(arbeiter - steinmannarbeitweganzahl.Value, 1)
         End If
         main.mannarbeitstein.Text -= steinmannarbeitweganzahl.Value
         main.dorfmannanzahlmain.Text += steinmannarbeitweganzahl.Value

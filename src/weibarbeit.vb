@@ -16,8 +16,8 @@ Public Class weibarbeit
 
         ' With a numeric operand, VB's + turns the label text into a Double and adds. Non-numeric
         ' text throws here.
-        main.weibarbeitnahrung.Text += Convert.ToDouble(nahrungweibarbeitanzahl.Value)
-        main.dorfweibanzahlmain.Text -= Convert.ToDouble(nahrungweibarbeitanzahl.Value)
+        main.weibarbeitnahrung.Text += nahrungweibarbeitanzahl.Value
+        main.dorfweibanzahlmain.Text -= nahrungweibarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
 
     End Sub
@@ -51,20 +51,20 @@ Public Class weibarbeit
     End Sub
 
     Private Sub nahrungweibarbeitweg_Click(sender As System.Object, e As System.EventArgs) Handles nahrungweibarbeitweg.Click
-        main.weibarbeitnahrung.Text -= Convert.ToDouble(nahrungweibarbeitweganzahl.Value)
-        main.dorfweibanzahlmain.Text += Convert.ToDouble(nahrungweibarbeitweganzahl.Value)
+        main.weibarbeitnahrung.Text -= nahrungweibarbeitweganzahl.Value
+        main.dorfweibanzahlmain.Text += nahrungweibarbeitweganzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit entzogen!")
     End Sub
 
     Private Sub holzweibarbeitzuweisen_Click(sender As System.Object, e As System.EventArgs) Handles holzweibarbeitzuweisen.Click
-        main.weibarbeitholz.Text += Convert.ToDouble(holzweibarbeitanzahl.Value)
-        main.dorfweibanzahlmain.Text -= Convert.ToDouble(holzweibarbeitanzahl.Value)
+        main.weibarbeitholz.Text += holzweibarbeitanzahl.Value
+        main.dorfweibanzahlmain.Text -= holzweibarbeitanzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit zugewiesen!")
     End Sub
 
     Private Sub holzweibarbeitweg_Click(sender As System.Object, e As System.EventArgs) Handles holzweibarbeitweg.Click
-        main.weibarbeitholz.Text -= Convert.ToDouble(holzweibarbeitweganzahl.Value)
-        main.dorfweibanzahlmain.Text += Convert.ToDouble(holzweibarbeitweganzahl.Value)
+        main.weibarbeitholz.Text -= holzweibarbeitweganzahl.Value
+        main.dorfweibanzahlmain.Text += holzweibarbeitweganzahl.Value
         MessageBox.Show("Sie haben ihre Dorfbewohner erfolgreich der Arbeit entzogen!")
     End Sub
 End Class
