@@ -79,15 +79,15 @@ Public Class loadgamescreen
                 ' program folder. Built with Path.Combine, since Mono's File.Exists does not map
                 ' backslashes even under MONO_IOMAP=all.
                 If File.Exists(Path.Combine("data", "saves", "slot1", "savegame.ini")) Then
-                    Dim x As New IniFile
-                    x.LoadFile("data\saves\slot1\savegame.ini")
+                    Dim ini As New IniFile
+                    ini.LoadFile("data\saves\slot1\savegame.ini")
 
                     ' Every section and key is optional. A missing one leaves that control's
                     ' current text as it was. Values are copied as text without any parsing, so
                     ' whatever the file holds is shown exactly as written.
-                    If (x.Sections.Contains("Resourcen")) Then
+                    If (ini.Sections.Contains("Resourcen")) Then
 
-                        Dim sect = x.Sections("Resourcen")
+                        Dim sect = ini.Sections("Resourcen")
 
                         If (sect.KeyValues.Contains("Gold")) Then
                             main.geld.Text = sect.KeyValues("Gold").Value
@@ -122,9 +122,9 @@ Public Class loadgamescreen
                     ' The same building names appear in two sections. "Gebäudeanzahl Main" fills
                     ' the main window and "Gebäudeanzahl Gebäude" fills the gebäude window, so the
                     ' two counts are stored separately.
-                    If (x.Sections.Contains("Gebäudeanzahl Main")) Then
+                    If (ini.Sections.Contains("Gebäudeanzahl Main")) Then
 
-                        Dim sect = x.Sections("Gebäudeanzahl Main")
+                        Dim sect = ini.Sections("Gebäudeanzahl Main")
 
                         If (sect.KeyValues.Contains("Wohnhaus")) Then
                             main.wohnhausanzahlmain.Text = sect.KeyValues("Wohnhaus").Value
@@ -160,9 +160,9 @@ Public Class loadgamescreen
 
                     End If
 
-                    If (x.Sections.Contains("Gebäudeanzahl Gebäude")) Then
+                    If (ini.Sections.Contains("Gebäudeanzahl Gebäude")) Then
 
-                        Dim sect = x.Sections("Gebäudeanzahl Gebäude")
+                        Dim sect = ini.Sections("Gebäudeanzahl Gebäude")
 
                         If (sect.KeyValues.Contains("Wohnhaus")) Then
                             gebäude.wohnhausanzahl.Text = sect.KeyValues("Wohnhaus").Value
@@ -198,9 +198,9 @@ Public Class loadgamescreen
 
                     End If
 
-                    If (x.Sections.Contains("Dorfbewohner Main")) Then
+                    If (ini.Sections.Contains("Dorfbewohner Main")) Then
 
-                        Dim sect = x.Sections("Dorfbewohner Main")
+                        Dim sect = ini.Sections("Dorfbewohner Main")
 
                         If (sect.KeyValues.Contains("Weiblich")) Then
                             main.dorfweibanzahlmain.Text = sect.KeyValues("Weiblich").Value
@@ -230,9 +230,9 @@ Public Class loadgamescreen
 
                     ' This one section fills two windows. Weiblich, Männlich and Forscher go to
                     ' wohnhaus, and Frontkämpfer goes to kaserne.
-                    If (x.Sections.Contains("Dorfbewohner Wohnhaus/Kaserne")) Then
+                    If (ini.Sections.Contains("Dorfbewohner Wohnhaus/Kaserne")) Then
 
-                        Dim sect = x.Sections("Dorfbewohner Wohnhaus/Kaserne")
+                        Dim sect = ini.Sections("Dorfbewohner Wohnhaus/Kaserne")
 
                         If (sect.KeyValues.Contains("Weiblich")) Then
                             wohnhaus.dorfweibanzahl.Text = sect.KeyValues("Weiblich").Value
@@ -252,9 +252,9 @@ Public Class loadgamescreen
 
                     End If
 
-                    If (x.Sections.Contains("Resourcen Abbau Main")) Then
+                    If (ini.Sections.Contains("Resourcen Abbau Main")) Then
 
-                        Dim sect = x.Sections("Resourcen Abbau Main")
+                        Dim sect = ini.Sections("Resourcen Abbau Main")
 
                         If (sect.KeyValues.Contains("Weibarbeitnahrung")) Then
                             main.weibarbeitnahrung.Text = sect.KeyValues("Weibarbeitnahrung").Value
@@ -289,9 +289,9 @@ Public Class loadgamescreen
                         End If
                     End If
 
-                    If (x.Sections.Contains("Punkte und Spielzeit")) Then
+                    If (ini.Sections.Contains("Punkte und Spielzeit")) Then
 
-                        Dim sect = x.Sections("Punkte und Spielzeit")
+                        Dim sect = ini.Sections("Punkte und Spielzeit")
 
                         If (sect.KeyValues.Contains("Punkte")) Then
                             main.points.Text = sect.KeyValues("Punkte").Value
@@ -314,9 +314,9 @@ Public Class loadgamescreen
                     ' The per-building sections below all share the key names "DerzeitArbeiter"
                     ' and "VerfügbareArbeiter". The section name alone decides which window
                     ' receives them.
-                    If (x.Sections.Contains("Mühle")) Then
+                    If (ini.Sections.Contains("Mühle")) Then
 
-                        Dim sect = x.Sections("Mühle")
+                        Dim sect = ini.Sections("Mühle")
 
                         If (sect.KeyValues.Contains("Mühlenanzahl")) Then
                             mühle.anzahlmühledesc.Text = sect.KeyValues("Mühlenanzahl").Value
@@ -336,9 +336,9 @@ Public Class loadgamescreen
 
                     End If
 
-                    If (x.Sections.Contains("Goldmine")) Then
+                    If (ini.Sections.Contains("Goldmine")) Then
 
-                        Dim sect = x.Sections("Goldmine")
+                        Dim sect = ini.Sections("Goldmine")
 
                         If (sect.KeyValues.Contains("Goldminenanzahl")) Then
                             goldmine.anzahlgoldminedesc.Text = sect.KeyValues("Goldminenanzahl").Value
@@ -358,9 +358,9 @@ Public Class loadgamescreen
 
                     End If
 
-                    If (x.Sections.Contains("Holzfälleranlage")) Then
+                    If (ini.Sections.Contains("Holzfälleranlage")) Then
 
-                        Dim sect = x.Sections("Holzfälleranlage")
+                        Dim sect = ini.Sections("Holzfälleranlage")
 
                         If (sect.KeyValues.Contains("Holzanzahl")) Then
                             holzfälleranlage.anzahlholzdesc.Text = sect.KeyValues("Holzanzahl").Value
@@ -380,9 +380,9 @@ Public Class loadgamescreen
 
                     End If
 
-                    If (x.Sections.Contains("Steinmine")) Then
+                    If (ini.Sections.Contains("Steinmine")) Then
 
-                        Dim sect = x.Sections("Steinmine")
+                        Dim sect = ini.Sections("Steinmine")
 
                         If (sect.KeyValues.Contains("Steinmineanzahl")) Then
                             steinmine.anzahlsteinminedesc.Text = sect.KeyValues("Steinmineanzahl").Value
