@@ -4,12 +4,12 @@ Public Class updater
     Private Pfad As String = Nothing
 
     Private Sub startgame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startgame.Click
-        Dim Onlineversionint As Integer
         Dim Clientversionint As Integer
+        Dim Onlineversionint As Integer
         ' Versions such as "1.0.5" are read as whole numbers (105) whatever the user's culture.
-        Onlineversionint = CInt(versionscheck.Text.Replace(".", ""))
+        Clientversionint = CInt(versionscheck.Text.Replace(".", ""))
         Try
-            Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini").Replace(".", ""))
+            Onlineversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini").Replace(".", ""))
         Catch ex As IO.IOException
             ' No version has been downloaded yet (the server was not reachable); Start needs none.
         End Try
@@ -34,7 +34,7 @@ Public Class updater
                 Exit Sub
             End Try
         Else
-            If Clientversionint = Onlineversionint Then
+            If Onlineversionint = Clientversionint Then
                 check1.Text = "Das Spiel ist auf der aktuellsten Version!"
                 startgame.Enabled = True
             End If
@@ -53,11 +53,11 @@ Public Class updater
             check1.Text = "Der Update-Server ist nicht erreichbar."
             Exit Sub
         End Try
-        Dim Onlineversionint As Integer
         Dim Clientversionint As Integer
-        Onlineversionint = CInt(versionscheck.Text.Replace(".", ""))
-        Clientversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini").Replace(".", ""))
-        If Clientversionint > Onlineversionint Then
+        Dim Onlineversionint As Integer
+        Clientversionint = CInt(versionscheck.Text.Replace(".", ""))
+        Onlineversionint = CInt(My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\version.ini").Replace(".", ""))
+        If Onlineversionint > Clientversionint Then
             check1.Text = "Update verfügbar..."
             startgame.Text = "Updaten!"
         End If
