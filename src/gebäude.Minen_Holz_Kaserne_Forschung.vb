@@ -30,19 +30,19 @@ Partial Public Class gebäude
             ' The line is appended to the file, then the whole file is reloaded into logbox, so
             ' the box always mirrors the file. The relative path resolves against the working
             ' directory. The extra CrLf after WriteLine leaves a blank line between entries.
-            Dim outputFilem As String = ("data\logbox.wal")
+            Dim logboxdatei As String = ("data\logbox.wal")
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
-            Dim sWriterm As IO.StreamWriter
-            sWriterm = IO.File.AppendText(outputFilem)
-            sWriterm.WriteLine("# Goldmine errichtet, du kannst nun Männliche Dorfbewohner Gold abbauen lassen, klicke dazu auf die Goldmine!" & ControlChars.CrLf)
-            sWriterm.Flush()
-            sWriterm.Close()
-            sWriterm.Dispose()
-            Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-            Main.logbox.Text = sReaderm.ReadToEnd
-            sReaderm.Close()
-            sReaderm.Dispose()
+            Dim writer As IO.StreamWriter
+            writer = IO.File.AppendText(logboxdatei)
+            writer.WriteLine("# Goldmine errichtet, du kannst nun Männliche Dorfbewohner Gold abbauen lassen, klicke dazu auf die Goldmine!" & ControlChars.CrLf)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New IO.StreamReader("data\logbox.wal")
+            Main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             ' Scrolling is repeated after Text is replaced so the newest entry stays in view.
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
@@ -85,19 +85,19 @@ Partial Public Class gebäude
   
     'Start Steinmine
     Private Sub steinminebau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles steinminebau.Click
-        Dim outputFilem As String = ("data\logbox.wal")
+        Dim logboxdatei As String = ("data\logbox.wal")
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
-        Dim sWriterm As IO.StreamWriter
-        sWriterm = IO.File.AppendText(outputFilem)
-        sWriterm.WriteLine("# Steinmine wird gebaut!" & ControlChars.CrLf)
-        sWriterm.Flush()
-        sWriterm.Close()
-        sWriterm.Dispose()
-        Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-        Main.logbox.Text = sReaderm.ReadToEnd
-        sReaderm.Close()
-        sReaderm.Dispose()
+        Dim writer As IO.StreamWriter
+        writer = IO.File.AppendText(logboxdatei)
+        writer.WriteLine("# Steinmine wird gebaut!" & ControlChars.CrLf)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New IO.StreamReader("data\logbox.wal")
+        Main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
         ' Start costs 56 wood, 72 gold and 12 stone. The cancel branch refunds exactly these
@@ -144,19 +144,19 @@ Partial Public Class gebäude
             steinminebau.Text = "Bauen"
         End If
         If steinminestatus.Value = "100" Then
-            Dim outputFilem As String = ("data\logbox.wal")
+            Dim logboxdatei As String = ("data\logbox.wal")
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
-            Dim sWriterm As IO.StreamWriter
-            sWriterm = IO.File.AppendText(outputFilem)
-            sWriterm.WriteLine("# Steinmine errichtet, du kannst nun Männliche Dorfbewohner Stein abbauen lassen, klicke dazu auf die Goldmine!" & ControlChars.CrLf)
-            sWriterm.Flush()
-            sWriterm.Close()
-            sWriterm.Dispose()
-            Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-            Main.logbox.Text = sReaderm.ReadToEnd
-            sReaderm.Close()
-            sReaderm.Dispose()
+            Dim writer As IO.StreamWriter
+            writer = IO.File.AppendText(logboxdatei)
+            writer.WriteLine("# Steinmine errichtet, du kannst nun Männliche Dorfbewohner Stein abbauen lassen, klicke dazu auf die Goldmine!" & ControlChars.CrLf)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New IO.StreamReader("data\logbox.wal")
+            Main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
         End If
@@ -191,19 +191,19 @@ Partial Public Class gebäude
 
     'Start Holzfälleranlage wird gebaut
     Private Sub holzbau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles holzbau.Click
-        Dim outputFilem As String = ("data\logbox.wal")
+        Dim logboxdatei As String = ("data\logbox.wal")
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
-        Dim sWriterm As IO.StreamWriter
-        sWriterm = IO.File.AppendText(outputFilem)
-        sWriterm.WriteLine("# Holzfälleranlage wird gebaut!" & ControlChars.CrLf)
-        sWriterm.Flush()
-        sWriterm.Close()
-        sWriterm.Dispose()
-        Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-        Main.logbox.Text = sReaderm.ReadToEnd
-        sReaderm.Close()
-        sReaderm.Dispose()
+        Dim writer As IO.StreamWriter
+        writer = IO.File.AppendText(logboxdatei)
+        writer.WriteLine("# Holzfälleranlage wird gebaut!" & ControlChars.CrLf)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New IO.StreamReader("data\logbox.wal")
+        Main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
         ' Start costs 120 wood and 19 gold. The cancel branch refunds the same amounts.
@@ -246,19 +246,19 @@ Partial Public Class gebäude
             holzbau.Text = "Bauen"
         End If
         If holzstatus.Value = "100" Then
-            Dim outputFilem As String = ("data\logbox.wal")
+            Dim logboxdatei As String = ("data\logbox.wal")
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
-            Dim sWriterm As IO.StreamWriter
-            sWriterm = IO.File.AppendText(outputFilem)
-            sWriterm.WriteLine("# Holzfälleranlage errichtet, du kannst nun Weibliche Dorfbewohner Holz hacken lassen, klicke dazu auf die Holzfälleranlage!" & ControlChars.CrLf)
-            sWriterm.Flush()
-            sWriterm.Close()
-            sWriterm.Dispose()
-            Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-            Main.logbox.Text = sReaderm.ReadToEnd
-            sReaderm.Close()
-            sReaderm.Dispose()
+            Dim writer As IO.StreamWriter
+            writer = IO.File.AppendText(logboxdatei)
+            writer.WriteLine("# Holzfälleranlage errichtet, du kannst nun Weibliche Dorfbewohner Holz hacken lassen, klicke dazu auf die Holzfälleranlage!" & ControlChars.CrLf)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New IO.StreamReader("data\logbox.wal")
+            Main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
         End If
@@ -306,19 +306,19 @@ Partial Public Class gebäude
 
     'Start Kaserne wird gebaut
     Private Sub kasernebau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kasernebau.Click
-        Dim outputFilem As String = ("data\logbox.wal")
+        Dim logboxdatei As String = ("data\logbox.wal")
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
-        Dim sWriterm As IO.StreamWriter
-        sWriterm = IO.File.AppendText(outputFilem)
-        sWriterm.WriteLine("# Kaserne wird gebaut!" & ControlChars.CrLf)
-        sWriterm.Flush()
-        sWriterm.Close()
-        sWriterm.Dispose()
-        Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-        Main.logbox.Text = sReaderm.ReadToEnd
-        sReaderm.Close()
-        sReaderm.Dispose()
+        Dim writer As IO.StreamWriter
+        writer = IO.File.AppendText(logboxdatei)
+        writer.WriteLine("# Kaserne wird gebaut!" & ControlChars.CrLf)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New IO.StreamReader("data\logbox.wal")
+        Main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
         ' Start costs 74 wood, 120 gold and 86 stone. The refund below mirrors these amounts.
@@ -364,19 +364,19 @@ Partial Public Class gebäude
             kasernebau.Text = "Bauen"
         End If
         If kasernestatus.Value = "100" Then
-            Dim outputFilem As String = ("data\logbox.wal")
+            Dim logboxdatei As String = ("data\logbox.wal")
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
-            Dim sWriterm As IO.StreamWriter
-            sWriterm = IO.File.AppendText(outputFilem)
-            sWriterm.WriteLine("# Kaserne errichtet, du kannst nun Soldaten Ausbilden, klicke dazu unten im Game Interface auf Kaserne!" & ControlChars.CrLf)
-            sWriterm.Flush()
-            sWriterm.Close()
-            sWriterm.Dispose()
-            Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-            Main.logbox.Text = sReaderm.ReadToEnd
-            sReaderm.Close()
-            sReaderm.Dispose()
+            Dim writer As IO.StreamWriter
+            writer = IO.File.AppendText(logboxdatei)
+            writer.WriteLine("# Kaserne errichtet, du kannst nun Soldaten Ausbilden, klicke dazu unten im Game Interface auf Kaserne!" & ControlChars.CrLf)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New IO.StreamReader("data\logbox.wal")
+            Main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
         End If
@@ -414,19 +414,19 @@ Partial Public Class gebäude
 
     'Start Forschungs Station wird gebaut
     Private Sub forschungbau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles forschungbau.Click
-        Dim outputFilem As String = ("data\logbox.wal")
+        Dim logboxdatei As String = ("data\logbox.wal")
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
-        Dim sWriterm As IO.StreamWriter
-        sWriterm = IO.File.AppendText(outputFilem)
-        sWriterm.WriteLine("# Forschungs Station wird gebaut!" & ControlChars.CrLf)
-        sWriterm.Flush()
-        sWriterm.Close()
-        sWriterm.Dispose()
-        Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-        Main.logbox.Text = sReaderm.ReadToEnd
-        sReaderm.Close()
-        sReaderm.Dispose()
+        Dim writer As IO.StreamWriter
+        writer = IO.File.AppendText(logboxdatei)
+        writer.WriteLine("# Forschungs Station wird gebaut!" & ControlChars.CrLf)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New IO.StreamReader("data\logbox.wal")
+        Main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         Main.logbox.SelectionStart = Main.logbox.Text.Length
         Main.logbox.ScrollToCaret()
         ' Start costs 310 gold and 198 stone, with no wood. The refund below mirrors these
@@ -469,19 +469,19 @@ Partial Public Class gebäude
             forschungbau.Text = "Bauen"
         End If
         If forschungstatus.Value = "100" Then
-            Dim outputFilem As String = ("data\logbox.wal")
+            Dim logboxdatei As String = ("data\logbox.wal")
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
-            Dim sWriterm As IO.StreamWriter
-            sWriterm = IO.File.AppendText(outputFilem)
-            sWriterm.WriteLine("# Forschungs Station errichtet, du kannst nun Forschung betreiben sofern du deine Dorfbewohner in der Universität ausbildest!" & ControlChars.CrLf)
-            sWriterm.Flush()
-            sWriterm.Close()
-            sWriterm.Dispose()
-            Dim sReaderm As New IO.StreamReader("data\logbox.wal")
-            Main.logbox.Text = sReaderm.ReadToEnd
-            sReaderm.Close()
-            sReaderm.Dispose()
+            Dim writer As IO.StreamWriter
+            writer = IO.File.AppendText(logboxdatei)
+            writer.WriteLine("# Forschungs Station errichtet, du kannst nun Forschung betreiben sofern du deine Dorfbewohner in der Universität ausbildest!" & ControlChars.CrLf)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New IO.StreamReader("data\logbox.wal")
+            Main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             Main.logbox.SelectionStart = Main.logbox.Text.Length
             Main.logbox.ScrollToCaret()
         End If

@@ -139,21 +139,21 @@ Partial Public Class gebäude
     ''' "Abbruch", a further click starts nothing.
     ''' </summary>
     Private Sub wohnhausbau_Click(sender As System.Object, e As System.EventArgs) Handles wohnhausbau.Click
-        Dim logboxft = "data\logbox.wal"
+        Dim logboxdatei = "data\logbox.wal"
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
         ' Appends one entry to the log file, then reloads the whole file into the log box, so the
         ' box mirrors everything the file holds.
-        Dim loggt As StreamWriter = File.AppendText(logboxft)
+        Dim writer As StreamWriter = File.AppendText(logboxdatei)
         ' WriteLine plus vbCrLf leaves an empty line after each entry.
-        loggt.WriteLine("# Wohnhaus wird gebaut!" & vbCrLf)
-        loggt.Flush()
-        loggt.Close()
-        loggt.Dispose()
-        Dim logboxd As New StreamReader("data\logbox.wal")
-        main.logbox.Text = logboxd.ReadToEnd
-        logboxd.Close()
-        logboxd.Dispose()
+        writer.WriteLine("# Wohnhaus wird gebaut!" & vbCrLf)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New StreamReader("data\logbox.wal")
+        main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
         '##########################################################################################################
@@ -211,18 +211,18 @@ Partial Public Class gebäude
 
 
             '############################
-            Dim logboxft = "data\logbox.wal"
+            Dim logboxdatei = "data\logbox.wal"
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
-            Dim loggt As StreamWriter = File.AppendText(logboxft)
-            loggt.WriteLine("# Wohnhaus errichtet, +25 Max. Einwohner!" & vbCrLf)
-            loggt.Flush()
-            loggt.Close()
-            loggt.Dispose()
-            Dim logboxd As New StreamReader("data\logbox.wal")
-            main.logbox.Text = logboxd.ReadToEnd
-            logboxd.Close()
-            logboxd.Dispose()
+            Dim writer As StreamWriter = File.AppendText(logboxdatei)
+            writer.WriteLine("# Wohnhaus errichtet, +25 Max. Einwohner!" & vbCrLf)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New StreamReader("data\logbox.wal")
+            main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
 
@@ -261,18 +261,18 @@ Partial Public Class gebäude
     End Sub
 
     Private Sub mühlebau_Click(sender As System.Object, e As System.EventArgs) Handles mühlebau.Click
-        Dim logboxft = "data\logbox.wal"
+        Dim logboxdatei = "data\logbox.wal"
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
-        Dim loggt As StreamWriter = File.AppendText(logboxft)
-        loggt.WriteLine("# Mühle wird gebaut!" & vbCrLf)
-        loggt.Flush()
-        loggt.Close()
-        loggt.Dispose()
-        Dim logboxd As New StreamReader("data\logbox.wal")
-        main.logbox.Text = logboxd.ReadToEnd
-        logboxd.Close()
-        logboxd.Dispose()
+        Dim writer As StreamWriter = File.AppendText(logboxdatei)
+        writer.WriteLine("# Mühle wird gebaut!" & vbCrLf)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New StreamReader("data\logbox.wal")
+        main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
         '##########################################################################################################
@@ -322,18 +322,18 @@ Partial Public Class gebäude
             mühlebau.Text = "Bauen"
 
             '############################
-            Dim logboxft = "data\logbox.wal"
+            Dim logboxdatei = "data\logbox.wal"
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
-            Dim loggt As StreamWriter = File.AppendText(logboxft)
-            loggt.WriteLine("# Mühle errichtet, du kannst nun Weibliche Dorfbewohner Nahrung sammeln lassen, klicke dazu auf die Mühle!" & vbCrLf)
-            loggt.Flush()
-            loggt.Close()
-            loggt.Dispose()
-            Dim logboxd As New StreamReader("data\logbox.wal")
-            main.logbox.Text = logboxd.ReadToEnd
-            logboxd.Close()
-            logboxd.Dispose()
+            Dim writer As StreamWriter = File.AppendText(logboxdatei)
+            writer.WriteLine("# Mühle errichtet, du kannst nun Weibliche Dorfbewohner Nahrung sammeln lassen, klicke dazu auf die Mühle!" & vbCrLf)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New StreamReader("data\logbox.wal")
+            main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
 
@@ -373,18 +373,18 @@ Partial Public Class gebäude
     End Sub
 
     Private Sub goldminebau_Click(sender As System.Object, e As System.EventArgs) Handles goldminebau.Click
-        Dim logboxft = "data\logbox.wal"
+        Dim logboxdatei = "data\logbox.wal"
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
-        Dim loggt As StreamWriter = File.AppendText(logboxft)
-        loggt.WriteLine("# Goldmine wird gebaut!" & vbCrLf)
-        loggt.Flush()
-        loggt.Close()
-        loggt.Dispose()
-        Dim logboxd As New StreamReader("data\logbox.wal")
-        main.logbox.Text = logboxd.ReadToEnd
-        logboxd.Close()
-        logboxd.Dispose()
+        Dim writer As StreamWriter = File.AppendText(logboxdatei)
+        writer.WriteLine("# Goldmine wird gebaut!" & vbCrLf)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New StreamReader("data\logbox.wal")
+        main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
         '##########################################################################################################

@@ -7,10 +7,10 @@ Public Class mühle
         securetimer1.Interval = "10"
         securetimer1.Start()
 
-        Dim mühledesc As New System.IO.StreamReader("data\resources\german\desc\mühle.wal")
-        Me.mühledesc.Text = mühledesc.ReadToEnd
-        mühledesc.Close()
-        mühledesc.Dispose()
+        Dim reader As New System.IO.StreamReader("data\resources\german\desc\mühle.wal")
+        mühledesc.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
     End Sub
 
     Private Sub mühleclose_Click(sender As Object, e As EventArgs) Handles mühleclose.Click

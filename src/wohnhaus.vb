@@ -25,15 +25,15 @@ Public Class wohnhaus
         main.logbox.ScrollToCaret()
         ' The line is appended and then the whole file is read back, so logbox always mirrors the
         ' file. The relative path depends on the working directory.
-        Dim fs1 As IO.StreamWriter = IO.File.AppendText(path1)
-        fs1.WriteLine("# Weiblicher Dorfbewohner wird erschaffen!" & vbNewLine)
-        fs1.Flush()
-        fs1.Close()
-        fs1.Dispose()
-        Dim fs2 As New IO.StreamReader("data\logbox.wal")
-        main.logbox.Text = fs2.ReadToEnd
-        fs2.Close()
-        fs2.Dispose()
+        Dim writer As IO.StreamWriter = IO.File.AppendText(path1)
+        writer.WriteLine("# Weiblicher Dorfbewohner wird erschaffen!" & vbNewLine)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New IO.StreamReader("data\logbox.wal")
+        main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
 
@@ -81,15 +81,15 @@ Public Class wohnhaus
             Dim path As String = "data\logbox.wal"
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
-            Dim fs As IO.StreamWriter = IO.File.AppendText(path)
-            fs.WriteLine("# Weiblicher Dorfbewohner erschaffen, lass deine Dorbewohner Arbeite!" & vbNewLine)
-            fs.Flush()
-            fs.Close()
-            fs.Dispose()
-            Dim fs2 As New IO.StreamReader("data\logbox.wal")
-            main.logbox.Text = fs2.ReadToEnd
-            fs2.Close()
-            fs2.Dispose()
+            Dim writer As IO.StreamWriter = IO.File.AppendText(path)
+            writer.WriteLine("# Weiblicher Dorfbewohner erschaffen, lass deine Dorbewohner Arbeite!" & vbNewLine)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New IO.StreamReader("data\logbox.wal")
+            main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
         End If
@@ -116,15 +116,15 @@ Public Class wohnhaus
         Dim path1 As String = "data\logbox.wal"
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
-        Dim fs1 As IO.StreamWriter = IO.File.AppendText(path1)
-        fs1.WriteLine("# Männlicher Dorfbewohner wird erschaffen!" & vbNewLine)
-        fs1.Flush()
-        fs1.Close()
-        fs1.Dispose()
-        Dim fs2 As New IO.StreamReader("data\logbox.wal")
-        main.logbox.Text = fs2.ReadToEnd
-        fs2.Close()
-        fs2.Dispose()
+        Dim writer As IO.StreamWriter = IO.File.AppendText(path1)
+        writer.WriteLine("# Männlicher Dorfbewohner wird erschaffen!" & vbNewLine)
+        writer.Flush()
+        writer.Close()
+        writer.Dispose()
+        Dim reader As New IO.StreamReader("data\logbox.wal")
+        main.logbox.Text = reader.ReadToEnd
+        reader.Close()
+        reader.Dispose()
         main.logbox.SelectionStart = main.logbox.Text.Length
         main.logbox.ScrollToCaret()
 
@@ -165,15 +165,15 @@ Public Class wohnhaus
             Dim path As String = "data\logbox.wal"
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
-            Dim fs As IO.StreamWriter = IO.File.AppendText(path)
-            fs.WriteLine("# Männlicher Dorfbewohner erschaffen, lass deine Dorbewohner Arbeite!" & vbNewLine)
-            fs.Flush()
-            fs.Close()
-            fs.Dispose()
-            Dim fs2 As New IO.StreamReader("data\logbox.wal")
-            main.logbox.Text = fs2.ReadToEnd
-            fs2.Close()
-            fs2.Dispose()
+            Dim writer As IO.StreamWriter = IO.File.AppendText(path)
+            writer.WriteLine("# Männlicher Dorfbewohner erschaffen, lass deine Dorbewohner Arbeite!" & vbNewLine)
+            writer.Flush()
+            writer.Close()
+            writer.Dispose()
+            Dim reader As New IO.StreamReader("data\logbox.wal")
+            main.logbox.Text = reader.ReadToEnd
+            reader.Close()
+            reader.Dispose()
             main.logbox.SelectionStart = main.logbox.Text.Length
             main.logbox.ScrollToCaret()
         End If
